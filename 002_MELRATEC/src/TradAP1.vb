@@ -1,0 +1,174 @@
+Partial Public Class TradAP1
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Dim CardID As Long
+    Dim CardTag As String
+    Dim hkDate As Date
+    Dim SHDateTable As SHDateTable
+
+    ''' <summary>
+    ''' Builds one row per day from the statement date to the due date, keeps only the chosen number
+    ''' of repayment days, splits the amount across them, plans swipes for each day and shows the
+    ''' result in the tree.
+    ''' </summary>
+    Private Sub LoadApDate(ByVal CardID As String, ByVal YearMonth As Integer)
+        Dim APDateTable As APDateTable
+        Dim ApCountDT As Integer
+        Dim ApCardProperties As New CardProperties
+        Dim CardInfo As New CardInfo
+        Dim APCountTime As Integer
+        ApCardProperties = CardInfo.Gets(CardID, YearMonth)
+        If SHDateTable IsNot Nothing Then SHDateTable = Nothing
+        If ApCardProperties.ApMoney < 1000 Then MsgBox("可按排的金额小于1000，无法安排！", MsgBoxStyle.OkOnly, Nothing) : Exit Sub
+        If Me.skbs.Text > 0 Then
+            If Val(Me.hkbs.Text) > Val(Me.skbs.Text) Then
+                MsgBox("刷卡笔数必须大于笔数！", MsgBoxStyle.OkOnly, Nothing)
+                Exit Sub
+            End If
+        End If
+        ' The five machine ratios must add up to exactly 100.
+        If Int(Me.msTxt.Text) + Int(Me.ybtxt.Text) + Int(Me.cyTxt.Text) + Int(Me.fdtxt.Text) + Int(Me.fctxt.Text) <> 100 Then
+            MsgBox("机器分配比加起来必须等于100%", MsgBoxStyle.OkOnly, Nothing)
+            Exit Sub
+        End If
+        Dim NoHK As String = String.Empty
+        APDateTable = New APDateTable("APDateTable")
+        Dim DataDateTime As Date = ApCardProperties.zdDate
+        Dim ProsState As String = String.Empty
+        Dim DCount As Integer = 0
+        Dim LineCount As Integer = 0
+        ' The range includes the due date. Each row is "date‖weekday‖amount‖isAP", and isAP is 1
+        ' for a usable day.
+        While Not DataDateTime > ApCardProperties.hkDate '生成日期表
+            ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖1" : LineCount = 1
+            If Me.CheckBoxX1.Checked Then If GetWeek(DataDateTime) = "周五" Or GetWeek(DataDateTime) = "周六" Then ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
+            If Me.CheckBoxX2.Checked Then If DateDiff(DateInterval.Day, DataDateTime, Today) = 0 Then ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
+            ' Past days are always excluded, whatever the check boxes say. A later rule overrides
+            ' an earlier one, so any exclusion sets the flag to 0.
+            If DateDiff(DateInterval.Day, DataDateTime, Today) > 0 Then ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
+            DCount += LineCount
+            APDateTable.Add(ProsState)
+            DataDateTime = DateAdd(DateInterval.Day, 1, DataDateTime)
+        End While
+        If DCount <= 0 Then MsgBox("没有有效的还款天数！", MsgBoxStyle.OkOnly, Nothing) : Exit Sub
+        If Me.hkbs.Text > DCount Then MsgBox("还款笔数最多只能" & DCount & "笔", MsgBoxStyle.OkOnly, Nothing) : Exit Sub
+        ' This many usable days must be switched off so that only hkbs days remain.
+        ApCountDT = DCount - Me.hkbs.Text '不还款的天数笔数。
+        If ApCountDT > 0 Then
+            Dim rows_isAP() As DataRow = APDateTable.DataTable.Select("isAP=1") : Dim fmark As Double = 1
+            While fmark <= (DCount - Me.hkbs.Text)
+ln1:
+                Dim r1 As New Random : Dim Rn As Integer
+                Rn = r1.Next(0, rows_isAP.Count - 1)
+                ' Indexes already chosen are kept in NoHK as "[n]", and a repeat draws again.
+                If InStr(NoHK, "[" & Rn & "]") = 0 Then rows_isAP(Rn)("isAP") = "0" : NoHK &= "[" & Rn & "]" Else GoTo ln1
+                fmark += 1
+            End While
+        End If
+        ' The advance repayment is removed first so it is not split again.
+        ApCardProperties.ApMoney -= ChkPrice.Text '总刷卡金额要减少当前先行还款。
+        Dim rows() As DataRow = APDateTable.DataTable.Select("isAP=1") '查询可还款的行。
+        Dim Rh As Integer = 0
+        APCountTime = Me.hkbs.Text
+        Dim Apmoney As Double = 0
+        Dim BeforeMoney As Double = ApCardProperties.ApMoney
+        Dim CardType As Double = 0
+        Dim PartMoney As Double = 0
+        For Each r In rows
+            If Me.hkbs.Text = 1 And DCount = 1 Then r("APMoney") = BeforeMoney : Exit For
+            ' The last usable row takes whatever remains, so the day amounts always add up to
+            ' ApMoney.
+            If Rh = rows.Count - 1 Then r("APMoney") = BeforeMoney : Exit For '到了最后一行循环全部刷掉
+            ' Integer average of what is left over the days still to fill. For example, 10000 over
+            ' 4 days gives 2500. Rn is 0.6 to 0.9, so the drawn amount falls between 1500 and
+            ' 2499.
+            CardType = BeforeMoney \ APCountTime '每张卡平均金额
+            Dim r1, r2 As New Random, Rn As Double
+            Rn = r2.Next(6, 10) / 10 : CardType = r1.Next(CardType * Rn, CardType) '根据系统自动填写的平均金额随机一个金额；
+            If CardType > 100 Then
+                CardType = ConversionInt(CardType, 2)
+            ElseIf CardType > 10 Then
+                CardType = ConversionInt(CardType, 1)
+            Else
+                CardType = ConversionInt(CardType, 0)
+            End If
+            If Rh = 0 Then
+                ' ChkPrice was taken out of ApMoney before the split and is added back here. isAP
+                ' = "2" marks this day so the swipe plan records the advance repayment separately.
+                r("APMoney") = CardType + ChkPrice.Text : BeforeMoney -= CardType : r("isAP") = "2" '生成第一笔还款 '标记 isAP=2 为已创建还款日
+                APCountTime -= 1 : Rh += 1 : GoTo SuikaUnknow
+            Else
+                Dim rr As New Random
+                Dim Rn2 As Integer
+                Rn2 = rr.Next(2, 6)
+                If InStr(NoHK, "[" & Rn2 & "]") > 0 Then Rn2 += 1
+                NoHK &= "[" & Rn2 & "]"
+                ' PartMoney is 5% of the drawn amount, and Rn2 is 2 to 5 of those parts. For
+                ' example, 2000 with Rn2 = 3 gives 2000 - 100 * 3 = 1700.
+                PartMoney = CardType \ 20
+                If PartMoney > 1000 Then
+                    PartMoney = ConversionInt(PartMoney, 3)
+                ElseIf PartMoney > 100 Then
+                    PartMoney = ConversionInt(PartMoney, 2)
+                ElseIf PartMoney > 10 Then
+                    PartMoney = ConversionInt(PartMoney, 1)
+                Else
+                    PartMoney = ConversionInt(PartMoney, 0)
+                End If
+                Apmoney = CardType - PartMoney * Rn2
+                BeforeMoney -= Apmoney
+                r("APMoney") = Apmoney : APCountTime -= 1 : Rh += 1
+            End If
+SuikaUnknow:
+        Next
+        Dim Rate As Double = 0, HKSpace As Double = 0
+        Dim ran As New Random
+        SHDateTable = New SHDateTable("SHDateTable")
+        Dim LastSH As Integer = 0 : Dim datagf As Object
+        For Each datagf In APDateTable.DataTable.Rows
+            ' Days with no amount (unused days) get no repayment or swipe rows.
+            HKSpace = datagf("APMoney") : If HKSpace = 0 Then GoTo DoneSHTI
+            If datagf("isAP") = "2" AndAlso ChkPrice.Text > 0 Then
+                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖还款‖" & ChkPrice.Text & "‖0‖" & "‖0") '第一次还款完成刷卡还款。
+                Dim Str1 As String = GetPos(ChkPrice.Text, datagf("APDay"))
+                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖刷卡‖" & ChkPrice.Text - ran.Next(1, 10) & "‖" & Str1.Split(",")(1) & "‖" & Str1.Split(",")(2) & "‖1")
+                HKSpace -= ChkPrice.Text
+            End If
+            SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖还款‖" & HKSpace & "‖0‖" & "‖0")
+            ' Swipes are taken from the day's amount until 10 or less is left. GetPos returns the
+            ' amount, machine ID and merchant name, comma-separated.
+            Do
+                Dim Str1 As String = GetPos(HKSpace, datagf("APDay"))
+                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖刷卡‖" & Str1.Split(",")(0) & "‖" & Str1.Split(",")(1) & "‖" & Str1.Split(",")(2) & "‖1")
+                HKSpace -= Double.Parse(Str1.Split(",")(0))
+            Loop While HKSpace > 10
+            LastSH += 1
+DoneSHTI:
+        Next
+        AdvTree2.Nodes.Clear()
+        Dim us As New DevComponents.AdvTree.Node
+        us.Text = NumberFilt.NumFilt(CardID, " ")
+        us.Name = CardID
+        us.Tag = Me.CardTag
+        us.ImageIndex = 0
+        us.Style = Me.red
+        For Each dataCG In APDateTable.DataTable.Rows
+            Dim datew As New DevComponents.AdvTree.Node
+            datew.Name = dataCG("APDay")
+            ' Past or unused days are shown greyed, with Tooltip -1. Usable days are expanded,
+            ' with Tooltip 1.
+            If Date.Parse(dataCG("APDay")) < Today Or dataCG("isAP") = "0" Then datew.Style = Me.gq : datew.Tooltip = -1 Else datew.Style = Me.AllowAp : datew.Expanded = True : datew.Tooltip = 1
+            datew.ImageIndex = 20 : datew.Tag = "0|0"
+            datew.Text = dataCG("APDay") & "（" & GetWeek(dataCG("APDay")) & ")，还款金额：" & dataCG("APMoney") & "，刷卡金额：" & Me.SHDateTable.DataTable.Compute("sum(apmoney)", "APDay='" & dataCG("APDay") & "' and aptype='刷卡'")
+            For Each shdate As DataRow In SHDateTable.DataTable.Select("APDay='" & dataCG("APDay") & "'", "ID asc")
+                datew.Nodes.Add(AddNode(shdate("APType"), shdate("APmoney") & "【机器：" & shdate("PID") & ")" & shdate("merName") & "】", shdate("APMoney"), shdate("APType")))
+            Next
+            us.Nodes.Add(datew)
+        Next
+        AdvTree2.Nodes.Add(us)
+        us.Expanded = True
+        Me.ExpandablePanel1.Expanded = False
+        CountApPrice()
+    End Sub
+
+End Class
