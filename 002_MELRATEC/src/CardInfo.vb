@@ -17,7 +17,7 @@ Public Class CardInfo
         tcp.hked = dv(0).Item("还款额度")
         tcp.MasterID = dv(0).Item("客户ID")
         tcp.MasterName = dv(0).Item("客户名字")
-        tcp.yxDay = dv(0).Item("有效期")
+        tcp.yxDay = dv(0).Item("EffectiveDate")
         tcp.zdDay = dv(0).Item("帐单日")
         sdb.Close()
         sdb.Dispose()
@@ -50,7 +50,7 @@ Public Class CardInfo
         tcp.hked = dv(0).Item("还款额度")
         tcp.MasterID = dv(0).Item("客户ID")
         tcp.MasterName = dv(0).Item("客户名字")
-        tcp.yxDay = dv(0).Item("有效期")
+        tcp.yxDay = dv(0).Item("EffectiveDate")
         tcp.zdDay = dv(0).Item("帐单日")
         tcp.yhje = dv(0).Item("已还金额")
         ' The amount still to repay is the limit minus what was repaid that month, for example

@@ -134,7 +134,7 @@ Public Class CardManage
 
             '密码非必填
             If PwdBox.Text = "" Then
-                DataGridViewX1.Rows(NewRowsIndex).Cells(密码.Index).Value = "0"
+                PwdBox.Text = "0"
             End If
             '临时额度非必填
             If Not IsNumeric(leBox.Text) Then
@@ -214,7 +214,7 @@ Public Class CardManage
                 ' The day is fixed at 01, matching the grid's yyyy-MM-01 format; for example, 2016
                 ' and 3 give 2016-3-01.
                 Dim EDate As Date = yxqYear.Text & "-" & yxqMonth.Text & "-01"  '拼接成卡有效期的日期
-                [MyBase].UpdateSql("INSERT INTO 卡片列表(卡号,密码,帐单日,还款日,CVV码,EffectiveDate,卡片额度,临时额度,还款额度,所属银行,客户ID,代理ID,PostDate,备注,增加日期) values ('" & CardBox.Text.Replace("'", "''") & "','" & PwdBox.Text.Replace("'", "''") & "'," & BillDay & "," & RepayDay & "," & CvvNo & "," & FormatDate.DateNum(EDate) & "," & CreditLimit & "," & TempLimit & "," & RepayAmount & ",'" & BankComList.Text.Replace("'", "''") & "'," & CMID & "," & Aid & "," & FormatDate.DateNum(Now) & ",'" & MarkBox.Text.Replace("'", "''") & "','" & Now & "')")
+                [MyBase].UpdateSql("INSERT INTO 卡片列表(卡号,密码,帐单日,还款日,CVV码,EffectiveDate,卡片额度,临时额度,还款额度,所属银行,客户ID,代理ID,客户名字,代理名字,PostDate,备注,增加日期) values ('" & CardBox.Text.Replace("'", "''") & "','" & PwdBox.Text.Replace("'", "''") & "'," & BillDay & "," & RepayDay & "," & CvvNo & "," & FormatDate.DateNum(EDate) & "," & CreditLimit & "," & TempLimit & "," & RepayAmount & ",'" & BankComList.Text.Replace("'", "''") & "'," & CMID & "," & Aid & ",@p0,@p1," & FormatDate.DateNum(Now) & ",'" & MarkBox.Text.Replace("'", "''") & "','" & Now & "')", Parm.CMCname, SalesName)
                 ' Keeps the 卡主列表 summary in step with the insert; deleting a card reverses both
                 ' figures.
                 [MyBase].UpdateSql("Update 卡主列表 set 卡数量=卡数量+1,卡片总额=卡片总额+" & CreditLimit & " where ID=" & CMID)

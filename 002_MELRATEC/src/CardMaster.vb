@@ -53,7 +53,7 @@ Partial Public Class CardMaster
                 drset(5) = dr("还款额度")
                 drset(6) = dr("帐单日")
                 drset(7) = dr("还款日")
-                drset(8) = dr("有效期")
+                drset(8) = dr("EffectiveDate")
                 ds.Tables("Table1").Rows.Add(drset)
             Next
             dv1 = Nothing

@@ -171,4 +171,51 @@ DoneSHTI:
         CountApPrice()
     End Sub
 
+    Dim PosRandom As New Random
+
+    ''' <summary>
+    ''' 按五类机器的分配比抽出一类，再从该类机器中抽出一台，返回 "金额,机器ID,商户名称"。
+    ''' 金额不超过 Money：2000 以下刷去全部（留 1 到 9 元），否则刷去四到七成。
+    ''' </summary>
+    Private Function GetPos(ByVal Money As Double, ByVal APDay As Date) As String
+        Dim Shares() As Double = {Val(msTxt.Text), Val(ybtxt.Text), Val(cyTxt.Text), Val(fdtxt.Text), Val(fctxt.Text)}
+        Dim Types() As String = {"ms", "yb", "cy", "fd", "fc"}
+        Dim Draw As Double = PosRandom.Next(1, 101)
+        Dim t As Integer = 0
+        While t < 4 AndAlso Draw > Shares(t)
+            Draw -= Shares(t) : t += 1
+        End While
+        Dim db As New SqlitDataBase
+        Dim dv As DataView = db.SelectSql("SELECT ID,商户名称 FROM 商户列表 WHERE 类型=@p0", Types(t))
+        If dv.Count = 0 Then dv = db.SelectSql("SELECT ID,商户名称 FROM 商户列表")
+        db.Close()
+        db.Dispose()
+        Dim Amount As Double
+        If Money <= 2000 Then
+            Amount = Money - PosRandom.Next(1, 10)
+            If Amount <= 0 Then Amount = Money
+        Else
+            Amount = ConversionInt(Money * PosRandom.Next(40, 71) / 100, 1)
+        End If
+        If dv.Count = 0 Then Return Amount & ",0,"
+        Dim Pos As DataRowView = dv(PosRandom.Next(0, dv.Count))
+        Return Amount & "," & Pos("ID") & "," & Pos("商户名称")
+    End Function
+
+    ''' <summary>计划中的一行：还款或刷卡</summary>
+    Private Function AddNode(ByVal NodeName As String, ByVal NodeText As String, ByVal NodeTag As Object, ByVal NodeType As String) As DevComponents.AdvTree.Node
+        Dim n As New DevComponents.AdvTree.Node
+        n.Name = NodeName
+        n.Text = NodeType & "：" & NodeText
+        n.Tag = NodeTag
+        n.Style = IIf(NodeType = "还款", Me.YesTradStyle, Me.NoTradStyle)
+        Return n
+    End Function
+
+    ''' <summary>计划的还款、刷卡笔数与金额合计</summary>
+    Private Sub CountApPrice()
+        Dim dt As DataTable = SHDateTable.DataTable
+        jyhkbs.Text = "还款 " & dt.Select("APType='还款'").Length & " 笔，共 " & Val(dt.Compute("sum(APMoney)", "APType='还款'") & "") & " 元；刷卡 " & dt.Select("APType='刷卡'").Length & " 笔，共 " & Val(dt.Compute("sum(APMoney)", "APType='刷卡'") & "") & " 元"
+    End Sub
+
 End Class

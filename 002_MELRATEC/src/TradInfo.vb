@@ -43,7 +43,7 @@ Public Class TradInfo
         GetData.BankName = TradData(0)("所属银行") & ""
         GetData.TradMark = TradData(0)("交易备注") & ""
         GetData.TradStatus = IIf(TradData(0)("还款状态") = "1", True, False)
-        GetData.EffectiveDate = TradData(0)("有效期")
+        GetData.EffectiveDate = TradData(0)("EffectiveDate")
         Return GetData
     End Function
 

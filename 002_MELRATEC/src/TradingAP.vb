@@ -94,7 +94,7 @@ Partial Public Class TradingAP
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub TradingAP_Load(sender As Object, e As EventArgs)
+    Private Sub TradingAP_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Turns off the check that raises an error when a control is used from a thread other than
         ' the one that created it; the card list is loaded on a separate thread started by
         ' ButtonX1.
@@ -208,5 +208,25 @@ Partial Public Class TradingAP
         Dim T As New Thread(AddressOf LoadCardMaster)
         T.Start()
 
+    End Sub
+
+    ''' <summary>
+    ''' 在 AdvTree1 中列出所选销售员客户的卡片及其当月数据；TradInfo.Gets 为没有当月帐的卡建立帐。
+    ''' </summary>
+    Private Sub LoadCardMaster()
+        Dim db As New SqlitDataBase
+        Dim dv As DataView = db.SelectSql("SELECT A.卡号 FROM 卡片列表 A JOIN 卡主列表 B ON A.客户ID=B.ID WHERE B.代理ID=@p0 ORDER BY A.客户ID,A.CID", AgentID)
+        db.Close()
+        db.Dispose()
+        Dim TradInfo As New TradInfo
+        AdvTree1.Nodes.Clear()
+        For Each r As DataRowView In dv
+            Dim Trad As TradProperties = TradInfo.Gets(r("卡号"), YearDay, comDate)
+            Dim n As New DevComponents.AdvTree.Node
+            n.Name = Trad.CardID
+            n.Tag = Trad
+            n.Text = NumberFilt.NumFilt(Trad.CardID, " ") & " " & Trad.MasterName & " " & Trad.BankName & "，还款额度：" & Trad.ReturnCount & "，已还：" & Trad.AlreadyReturnCount & "，已刷：" & Trad.ConsumerReturnCount & "，还款日：" & Format(Trad.hkDay, "yyyy-MM-dd")
+            AdvTree1.Nodes.Add(n)
+        Next
     End Sub
 End Class

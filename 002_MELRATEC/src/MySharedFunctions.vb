@@ -1,0 +1,12 @@
+Public Module MySharedFunctions
+    ''' <summary>星期几，如 周一</summary>
+    Public Function GetWeek(ByVal D As Date) As String
+        Return "周" & "日一二三四五六".Chars(D.DayOfWeek)
+    End Function
+
+    ''' <summary>向下取整到 10 的 n 次方的倍数，如 (2345, 2) 为 2300</summary>
+    Public Function ConversionInt(ByVal Value As Double, ByVal n As Integer) As Double
+        Dim Unit As Double = 10 ^ n
+        Return Math.Floor(Value / Unit) * Unit
+    End Function
+End Module
