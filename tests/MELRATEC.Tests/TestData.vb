@@ -1,0 +1,34 @@
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Starts each test on a new database made from the shipped schema, with a few rows.</summary>
+Public Module TestData
+    Public Const Card1 As Long = 6225880123456789
+    Public Const Card2 As Long = 4367420011112222
+
+    Public Sub Reset()
+        File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, SqlitDataBase.DataBaseFile))
+        Dim db As New SqlitDataBase
+        db.UpdateSql("INSERT INTO 销售列表(ID,姓名,收费) VALUES (1,'张三',200),(2,'李四',300)")
+        db.UpdateSql("INSERT INTO 卡主列表(ID,姓名,代理ID,卡数量,卡片总额) VALUES (1,'王五',1,2,30000),(2,'O''Neil',2,0,0)")
+        AddCard(db, "A1", Card1, 5, 25, 5000, 10000)
+        AddCard(db, "A2", Card2, 20, 8, 3000, 20000)
+        db.UpdateSql("INSERT INTO 商户列表(商户名称,类型,费率) VALUES ('超市','ms',0.38),('酒店','ms',0.6),('加油站','yb',0.38)")
+        db.Close()
+        db.Dispose()
+    End Sub
+
+    Private Sub AddCard(ByVal db As SqlitDataBase, ByVal Code As String, ByVal Card As Long, ByVal zd As Integer, ByVal hk As Integer, ByVal hked As Integer, ByVal ed As Integer)
+        db.UpdateSql("INSERT INTO 卡片列表(编号,卡号,密码,帐单日,还款日,EffectiveDate,卡片额度,还款额度,所属银行,客户ID,代理ID,客户名字,代理名字,备注) VALUES (@p0,@p1,'0',@p2,@p3,20201101,@p4,@p5,'招商银行',1,1,'王五','张三','')", Code, Card, zd, hk, ed, hked)
+    End Sub
+
+    ''' <summary>First value of a query on the test database.</summary>
+    Public Function Scalar(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
+        Dim db As New SqlitDataBase
+        Dim dv As DataView = db.SelectSql(Sql, Values)
+        db.Close()
+        db.Dispose()
+        Return If(dv.Count = 0, Nothing, dv(0)(0))
+    End Function
+End Module
