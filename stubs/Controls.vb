@@ -16,6 +16,17 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ComboBoxEx
         Inherits ComboBox
         Public Property Style As eDotNetBarStyle
+
+        ''' <summary>
+        ''' As Windows Forms does on .NET (Mono throws here): an item without the DisplayMember
+        ''' property, such as a SelectedValue, gives its own text.
+        ''' </summary>
+        Public Shadows Function GetItemText(ByVal item As Object) As String
+            If item IsNot Nothing AndAlso DisplayMember <> "" AndAlso TypeDescriptor.GetProperties(item).Find(DisplayMember, True) Is Nothing Then
+                Return Convert.ToString(item)
+            End If
+            Return MyBase.GetItemText(item)
+        End Function
     End Class
 
     ''' <summary>A titled group of controls.</summary>

@@ -4,22 +4,19 @@ Public Class RulesTests
 
     <Fact>
     Public Sub SoftAgentReadsEachFieldOfAgentDbOrItsDefault()
-        Dim AgentFile As String = Path.Combine(Application.StartupPath, "Agent.db")
-        Dim Kept As Byte() = If(File.Exists(AgentFile), File.ReadAllBytes(AgentFile), Nothing)
-        Try
-            File.WriteAllText(AgentFile, "卡管家,http://a.example,a.rar,42")
-            Assert.Equal("卡管家", SoftAgent.SoftName())
-            Assert.Equal("http://a.example", SoftAgent.SoftUrl())
-            Assert.Equal("a.rar", SoftAgent.SoftDownName())
-            Assert.Equal("42", SoftAgent.SoftAgentID())
-            File.WriteAllText(AgentFile, "A,B")
-            Assert.Equal("cardmanager.rar", SoftAgent.SoftDownName())
-            Assert.Equal("0", SoftAgent.SoftAgentID())
-            File.WriteAllText(AgentFile, "no comma")
-            Assert.Equal("信用卡管理系统", SoftAgent.SoftName())
-        Finally
-            If Kept Is Nothing Then File.Delete(AgentFile) Else File.WriteAllBytes(AgentFile, Kept)
-        End Try
+        TestData.WithAgentFile("卡管家,http://a.example,a.rar,42",
+            Sub()
+                Assert.Equal("卡管家", SoftAgent.SoftName())
+                Assert.Equal("http://a.example", SoftAgent.SoftUrl())
+                Assert.Equal("a.rar", SoftAgent.SoftDownName())
+                Assert.Equal("42", SoftAgent.SoftAgentID())
+            End Sub)
+        TestData.WithAgentFile("A,B",
+            Sub()
+                Assert.Equal("cardmanager.rar", SoftAgent.SoftDownName())
+                Assert.Equal("0", SoftAgent.SoftAgentID())
+            End Sub)
+        TestData.WithAgentFile("no comma", Sub() Assert.Equal("信用卡管理系统", SoftAgent.SoftName()))
     End Sub
 
     <Fact>

@@ -23,6 +23,26 @@ Public Module TestData
         db.UpdateSql("INSERT INTO 卡片列表(编号,卡号,密码,帐单日,还款日,EffectiveDate,卡片额度,还款额度,所属银行,客户ID,代理ID,客户名字,代理名字,备注) VALUES (@p0,@p1,'0',@p2,@p3,20201101,@p4,@p5,'招商银行',1,1,'王五','张三','')", Code, Card, zd, hk, ed, hked)
     End Sub
 
+    ''' <summary>Runs Action with Agent.db beside the running exe holding Content, then puts the file back.</summary>
+    Public Sub WithAgentFile(ByVal Content As String, ByVal Action As Action)
+        Dim AgentFile As String = Path.Combine(Application.StartupPath, "Agent.db")
+        Dim Kept As Byte() = If(File.Exists(AgentFile), File.ReadAllBytes(AgentFile), Nothing)
+        Try
+            File.WriteAllText(AgentFile, Content)
+            Action()
+        Finally
+            If Kept Is Nothing Then File.Delete(AgentFile) Else File.WriteAllBytes(AgentFile, Kept)
+        End Try
+    End Sub
+
+    ''' <summary>A control or member of a form, whatever its access.</summary>
+    Public Function Member(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Dim Flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
+        Dim Prop As Reflection.PropertyInfo = Owner.GetType().GetProperty(Name, Flags)
+        If Prop IsNot Nothing Then Return CType(Prop.GetValue(Owner), T)
+        Return CType(Owner.GetType().GetField(Name, Flags).GetValue(Owner), T)
+    End Function
+
     ''' <summary>First value of a query on the test database.</summary>
     Public Function Scalar(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
         Dim db As New SqlitDataBase
