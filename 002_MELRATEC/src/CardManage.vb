@@ -8,6 +8,8 @@ Public Class CardManage
     Dim LoadComplete As Boolean = False  '设置是否加载完毕
     Dim SalesName As String = String.Empty  '业务员名称
     Dim NewRowsIndex As Integer = -1 '行序号
+    '银行列表，CardMaster 增加卡片时也用
+    Friend Const BankNames As String = "招商银行、建设银行、中国银行、农业银行、工商银行、民生银行、平安银行、兴业银行、交通银行、光大银行、中信银行、华夏银行、邮政储蓄银行、浦东发展银行、深圳发展银行、广发银行、北京银行、南京银行、重庆银行、大连银行、广州银行、宁波银行、杭州银行、上海银行、温州银行"
  
 
     Private Sub CardManage_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -28,7 +30,7 @@ Public Class CardManage
         ' Item 0 is a prompt, and ButtonX1 rejects it by its text, so both strings must stay
         ' identical.
         BankComList.Items.Add("填写或选择")
-        Dim L As String = "招商银行、建设银行、中国银行、农业银行、工商银行、民生银行、平安银行、兴业银行、交通银行、光大银行、中信银行、华夏银行、邮政储蓄银行、浦东发展银行、深圳发展银行、广发银行、北京银行、南京银行、重庆银行、大连银行、广州银行、宁波银行、杭州银行、上海银行、温州银行"
+        Dim L As String = BankNames
         Dim tmpStr As String
         For Each tmpStr In Split(L, "、")
             BankComList.Items.Add(tmpStr)
@@ -75,6 +77,7 @@ Public Class CardManage
         ' layout.
         DataGridViewX1.Size = New Point(DataGridViewX1.Size.Width, DataGridViewX1.Size.Height - 120)
         DataGridViewX1.Location = New Point(0, DataGridViewX1.Location.Y + 120)
+        ButtonItem9.Visible = False
     End Sub
 
     Private Sub DataGridViewX1_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridViewX1.CellMouseDown
@@ -271,5 +274,6 @@ Public Class CardManage
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
         DataGridViewX1.Size = New Point(DataGridViewX1.Size.Width, DataGridViewX1.Size.Height + 120)
         DataGridViewX1.Location = New Point(0, DataGridViewX1.Location.Y - 120)
+        ButtonItem9.Visible = True
     End Sub
 End Class

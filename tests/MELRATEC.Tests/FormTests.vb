@@ -8,7 +8,7 @@ Public Class FormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
             f.Dispose()
         Next
     End Sub
@@ -60,11 +60,7 @@ Public Class FormTests
         Member(Of ComboBox)(Plans, "SalesBox").SelectedIndex = 0
         Member(Of Button)(Plans, "ButtonX1").PerformClick()
         Dim Tree As AdvTree = Member(Of AdvTree)(Plans, "AdvTree1")
-        Dim Waited As Integer = 0
-        While Tree.Nodes.Count < 2 AndAlso Waited < 100
-            Threading.Thread.Sleep(50) : Waited += 1
-        End While
-        Assert.Equal(2, Tree.Nodes.Count)
+        Assert.True(WaitFor(Function() Tree.Nodes.Count = 2))
         Assert.StartsWith("6225 8801 2345 6789 王五", Tree.Nodes(0).Text)
         Dim Month As Integer = Today.Year * 100 + Today.Month
         Assert.Equal(2L, TestData.Scalar("SELECT COUNT(*) FROM 交易帐表 WHERE 交易年月=@p0", Month))

@@ -43,6 +43,16 @@ Public Module TestData
         Return CType(Owner.GetType().GetField(Name, Flags).GetValue(Owner), T)
     End Function
 
+    ''' <summary>Lets the forms work until Done is true, for at most five seconds.</summary>
+    Public Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
+        Dim Until As Date = Now.AddSeconds(5)
+        While Not Done() AndAlso Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return Done()
+    End Function
+
     ''' <summary>First value of a query on the test database.</summary>
     Public Function Scalar(ByVal Sql As String, ByVal ParamArray Values() As Object) As Object
         Dim db As New SqlitDataBase
