@@ -156,6 +156,13 @@ Namespace DevComponents.DotNetBar
         Private m_Expanded As Boolean = True
         Private m_Height As Integer
         Public Property TitleText As String
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            e.Graphics.DrawString(TitleText, Font, SystemBrushes.ControlText, 4, 5)
+            e.Graphics.DrawRectangle(SystemPens.ControlDark, 0, 0, Width - 1, Height - 1)
+        End Sub
+
         ''' <summary>A collapsed panel keeps only a title-high strip.</summary>
         Public Property Expanded As Boolean
             Get
