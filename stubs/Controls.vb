@@ -21,6 +21,15 @@ Namespace DevComponents.DotNetBar.Controls
         ''' As Windows Forms does on .NET (Mono throws here): an item without the DisplayMember
         ''' property, such as a SelectedValue, gives its own text.
         ''' </summary>
+        ''' <summary>Draws the items itself when the list is owner-drawn, as DotNetBar does.</summary>
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then
+                TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            End If
+            MyBase.OnDrawItem(e)
+        End Sub
+
         Public Shadows Function GetItemText(ByVal item As Object) As String
             If item IsNot Nothing AndAlso DisplayMember <> "" AndAlso TypeDescriptor.GetProperties(item).Find(DisplayMember, True) Is Nothing Then
                 Return Convert.ToString(item)

@@ -42,6 +42,7 @@ Namespace DevComponents.Editors
         End Sub
         Public Shadows Property Value As Integer
             Get
+                ValidateEditText()
                 Return CInt(MyBase.Value)
             End Get
             Set(ByVal value As Integer)
@@ -63,6 +64,7 @@ Namespace DevComponents.Editors
         End Sub
         Public Shadows Property Value As Double
             Get
+                ValidateEditText()
                 Return CDbl(MyBase.Value)
             End Get
             Set(ByVal value As Double)
@@ -93,11 +95,18 @@ Namespace DevComponents.Editors.DateTimeAdv
 
     Public Class DateTimeInput
         Inherits DateTimePicker
+        Implements ISupportInitialize
         Public Property BackgroundStyle As New ElementStyle
         Public Property ButtonDropDown As New InputButtonSettings
         Public Property IsPopupCalendarOpen As Boolean
         Public Property MonthCalendar As New MonthCalendarItem
         Public Property Style As eDotNetBarStyle
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
 End Namespace
