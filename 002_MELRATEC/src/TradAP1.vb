@@ -171,6 +171,158 @@ DoneSHTI:
         CountApPrice()
     End Sub
 
+    Dim YearMonth As Integer
+    Dim comDate As Date
+
+    Private Sub TradAP1_Load(sender As Object, e As EventArgs) Handles Me.Load
+        MonthCombox.DataSource = New MonthData().List
+        MonthCombox.DisplayMember = "Text"
+        MonthCombox.ValueMember = "Key"
+        If MonthCombox.Items.Count > 0 Then MonthCombox.SelectedIndex = MonthCombox.Items.Count - 1
+        SalesBox.DataSource = New ShowSalse().List1
+        SalesBox.DisplayMember = "Text"
+        SalesBox.ValueMember = "strkey"
+        If SalesBox.Items.Count > 0 Then SalesBox.SelectedIndex = 0
+        LoadPos()
+        LoadTemplates()
+    End Sub
+
+    ''' <summary>没有机器的类别不可用，分配比为 0；其余类别平分 100</summary>
+    Private Sub LoadPos()
+        Dim Pos As PosTypeList = New ShowPos().List
+        Dim Boxes() As TextBox = {msTxt, ybtxt, cyTxt, fdtxt, fctxt}
+        Dim Counts() As Integer = {Pos.msType, Pos.ybType, Pos.cyType, Pos.fdType, Pos.fcType}
+        Dim Notes() As Label = {LabelX19, LabelX20, LabelX21, LabelX22, LabelX23}
+        Dim Kinds As Integer = Counts.Count(Function(n) n > 0)
+        Dim Rest As Integer = 100
+        For i As Integer = 4 To 0 Step -1
+            Boxes(i).Enabled = Counts(i) > 0
+            Notes(i).Text = Counts(i) & " 台"
+            If Counts(i) = 0 Then
+                Boxes(i).Text = 0
+            Else
+                Kinds -= 1
+                Boxes(i).Text = If(Kinds = 0, Rest, 100 \ Counts.Count(Function(n) n > 0))
+                Rest -= Boxes(i).Text
+            End If
+        Next
+    End Sub
+
+    '读取所选月份与销售的卡片
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
+        comDate = CDate(MonthCombox.GetItemText(MonthCombox.SelectedItem).Replace("年", "-").Replace("月", "-") + "01")
+        YearMonth = MonthCombox.GetItemText(MonthCombox.SelectedValue)
+        TradingAP.ListCards(AdvTree1, Split(SalesBox.GetItemText(SalesBox.SelectedValue), "|")(0), YearMonth, comDate)
+        CardID = 0
+        LabelX3.Text = "请在左边选择卡片"
+    End Sub
+
+    '选择卡片
+    Private Sub AdvTree1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles AdvTree1.AfterSelect
+        Dim Trad As TradProperties = TryCast(e.Node.Tag, TradProperties)
+        If Trad Is Nothing Then Exit Sub
+        CardID = Trad.CardID
+        CardTag = e.Node.Text
+        hkDate = Trad.hkDay
+        LabelX3.Text = "已选：" & NumberFilt.NumFilt(CardID, " ") & " " & Trad.MasterName & "，还款日：" & Format(hkDate, "yyyy-MM-dd")
+    End Sub
+
+    '按选项安排所选卡片当月的还款与刷卡
+    Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
+        If CardID = 0 Then
+            MsgBox("请先选择卡片")
+            Exit Sub
+        End If
+        LoadApDate(CardID, YearMonth)
+    End Sub
+
+    '清空安排，重新显示选项
+    Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
+        AdvTree2.Nodes.Clear()
+        jyhkbs.Text = ""
+        ExpandablePanel1.Expanded = True
+    End Sub
+
+    '显示或收起安排选项
+    Private Sub ReflectionImage1_Click(sender As Object, e As EventArgs) Handles ReflectionImage1.Click
+        ExpandablePanel1.Expanded = Not ExpandablePanel1.Expanded
+    End Sub
+
+    Private Sub ButtonItem4_Click(sender As Object, e As EventArgs) Handles ButtonItem4.Click
+        AdvTree2.ExpandAll()
+    End Sub
+
+    Private Sub ButtonItem12_Click(sender As Object, e As EventArgs) Handles ButtonItem12.Click
+        AdvTree2.CollapseAll()
+    End Sub
+
+    '安排选中的卡片
+    Private Sub ButtonItem5_Click(sender As Object, e As EventArgs) Handles ButtonItem5.Click
+        ButtonX2.PerformClick()
+    End Sub
+
+    Private Sub ButtonItem6_Click(sender As Object, e As EventArgs) Handles ButtonItem6.Click
+        If comDate <> Nothing Then TradingAP.ListCards(AdvTree1, Split(SalesBox.GetItemText(SalesBox.SelectedValue), "|")(0), YearMonth, comDate)
+    End Sub
+
+    ''' <summary>选项的文字：还款笔数|刷卡笔数|先行还款|五类分配比|周五周六|今天</summary>
+    Private Function Options() As String
+        Return Join({hkbs.Text, skbs.Text, ChkPrice.Text, msTxt.Text, ybtxt.Text, cyTxt.Text, fdtxt.Text, fctxt.Text, CInt(CheckBoxX1.Checked), CInt(CheckBoxX2.Checked)}, "|")
+    End Function
+
+    Private Sub LoadTemplates()
+        TemplateList.Items.Clear()
+        Dim db As New SqlitDataBase
+        For Each r As DataRowView In db.SelectSql("SELECT ID,名称 FROM 安排模板 ORDER BY ID")
+            TemplateList.Items.Add(New ComboxData(CInt(r("ID")), r("名称")))
+        Next
+        db.Close()
+        db.Dispose()
+    End Sub
+
+    '以输入的名称保存当前选项
+    Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
+        If Trim(TemplateList.Text) = "" Then
+            MsgBox("请输入模板名称")
+            Exit Sub
+        End If
+        Dim db As New SqlitDataBase
+        db.UpdateSql("INSERT INTO 安排模板(名称,设置) VALUES (@p0,@p1)", Trim(TemplateList.Text), Options())
+        db.Close()
+        db.Dispose()
+        LoadTemplates()
+    End Sub
+
+    '使用所选模板的选项
+    Private Sub TemplateList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TemplateList.SelectedIndexChanged
+        Dim Template As ComboxData = TryCast(TemplateList.SelectedItem, ComboxData)
+        If Template Is Nothing Then Exit Sub
+        Dim db As New SqlitDataBase
+        Dim v() As String = Split(db.SelectSql("SELECT 设置 FROM 安排模板 WHERE ID=@p0", Template.Key)(0)(0), "|")
+        db.Close()
+        db.Dispose()
+        Dim Boxes() As TextBox = {hkbs, skbs, ChkPrice, msTxt, ybtxt, cyTxt, fdtxt, fctxt}
+        For i As Integer = 0 To Boxes.Length - 1
+            Boxes(i).Text = v(i)
+        Next
+        CheckBoxX1.Checked = v(8) <> "0"
+        CheckBoxX2.Checked = v(9) <> "0"
+    End Sub
+
+    Private Sub ButtonItem7_Click(sender As Object, e As EventArgs) Handles ButtonItem7.Click
+        Dim Template As ComboxData = TryCast(TemplateList.SelectedItem, ComboxData)
+        If Template Is Nothing Then Exit Sub
+        Dim db As New SqlitDataBase
+        db.UpdateSql("DELETE FROM 安排模板 WHERE ID=@p0", Template.Key)
+        db.Close()
+        db.Dispose()
+        LoadTemplates()
+    End Sub
+
+    Private Sub ButtonItem8_Click(sender As Object, e As EventArgs) Handles ButtonItem8.Click
+        LoadTemplates()
+    End Sub
+
     Dim PosRandom As New Random
 
     ''' <summary>

@@ -210,23 +210,28 @@ Partial Public Class TradingAP
 
     End Sub
 
-    ''' <summary>
-    ''' 在 AdvTree1 中列出所选销售员客户的卡片及其当月数据；TradInfo.Gets 为没有当月帐的卡建立帐。
-    ''' </summary>
     Private Sub LoadCardMaster()
+        ListCards(AdvTree1, AgentID, YearDay, comDate)
+    End Sub
+
+    ''' <summary>
+    ''' 在 Tree 中列出销售员客户的卡片及其当月数据（TradAP1 也用），每个节点的 Tag 为卡片的 TradProperties；
+    ''' TradInfo.Gets 为没有当月帐的卡建立帐。
+    ''' </summary>
+    Friend Shared Sub ListCards(ByVal Tree As DevComponents.AdvTree.AdvTree, ByVal AgentID As Integer, ByVal YearDay As Integer, ByVal comDate As Date)
         Dim db As New SqlitDataBase
         Dim dv As DataView = db.SelectSql("SELECT A.卡号 FROM 卡片列表 A JOIN 卡主列表 B ON A.客户ID=B.ID WHERE B.代理ID=@p0 ORDER BY A.客户ID,A.CID", AgentID)
         db.Close()
         db.Dispose()
         Dim TradInfo As New TradInfo
-        AdvTree1.Nodes.Clear()
+        Tree.Nodes.Clear()
         For Each r As DataRowView In dv
             Dim Trad As TradProperties = TradInfo.Gets(r("卡号"), YearDay, comDate)
             Dim n As New DevComponents.AdvTree.Node
             n.Name = Trad.CardID
             n.Tag = Trad
             n.Text = NumberFilt.NumFilt(Trad.CardID, " ") & " " & Trad.MasterName & " " & Trad.BankName & "，还款额度：" & Trad.ReturnCount & "，已还：" & Trad.AlreadyReturnCount & "，已刷：" & Trad.ConsumerReturnCount & "，还款日：" & Format(Trad.hkDay, "yyyy-MM-dd")
-            AdvTree1.Nodes.Add(n)
+            Tree.Nodes.Add(n)
         Next
     End Sub
 End Class
