@@ -30,6 +30,12 @@ Namespace DevComponents.AdvTree
         Public Property DragDropEnabled As Boolean
         Public Property NodesConnector As NodeConnector
 
+        ''' <summary>A right click selects the node, so that its context menu acts on it.</summary>
+        Protected Overrides Sub OnNodeMouseClick(ByVal e As TreeNodeMouseClickEventArgs)
+            If e.Button = MouseButtons.Right Then SelectedNode = e.Node
+            MyBase.OnNodeMouseClick(e)
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -111,26 +111,30 @@ Public Class CardTradManage
             MsgBox("刷卡必须选择机器")
             Exit Sub
         End If
-        Dim Money As Double = Val(TradMoney.Text)
-        Dim MerMoney As Double = 0
-        Dim PosID As Object = 0
-        Dim PosName As String = ""
-        If TradType = "刷卡" Then
-            MerMoney = Math.Round(Money * PosRate() / 100, 2)
-            PosID = PosList.SelectedValue
-            PosName = PosList.Text
-        End If
-        Dim TradDay As Date = DateTimeInput1.Value.Date
+        RecordTrad(Card, YearMonth, TradType, Val(TradMoney.Text), If(TradType = "刷卡", PosList.SelectedValue, 0), DateTimeInput1.Value.Date, TradMark.Text)
+        TradMoney.Text = "0"
+        TradMark.Text = ""
+        LoadMonth(comDate)
+    End Sub
+
+    ''' <summary>
+    ''' 在交易列表中记录卡片的一笔还款或刷卡（刷卡费用按机器的费率），并计入该月的帐（TradingAP 也用）
+    ''' </summary>
+    Friend Shared Sub RecordTrad(ByVal Card As CardProperties, ByVal YearMonth As Integer, ByVal TradType As String, ByVal Money As Double, ByVal PosID As Integer, ByVal TradDay As Date, ByVal Mark As String)
         Dim db As New SqlitDataBase
+        Dim MerMoney As Double = 0
+        Dim PosName As String = ""
+        Dim Pos As DataView = db.SelectSql("SELECT 商户名称,费率 FROM 商户列表 WHERE ID=@p0", PosID)
+        If Pos.Count > 0 Then
+            MerMoney = Math.Round(Money * Pos(0)("费率") / 100, 2)
+            PosName = Pos(0)("商户名称")
+        End If
         db.UpdateSql("INSERT INTO 交易列表(编号,卡号,交易类型,交易金额,商户ID,商户名称,交易费用,交易日期,交易年月,客户ID,代理ID,备注,增加日期) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)",
-                     Card.CodeID, CardID, TradType, Money, PosID, PosName, MerMoney, Format(TradDay, "yyyy-MM-dd"), YearMonth, Card.MasterID, Card.AgentID, TradMark.Text, Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                     Card.CodeID, Card.CardID, TradType, Money, PosID, PosName, MerMoney, Format(TradDay, "yyyy-MM-dd"), YearMonth, Card.MasterID, Card.AgentID, Mark, Now.ToString("yyyy-MM-dd HH:mm:ss"))
         db.Close()
         db.Dispose()
         Dim Up As New UpInfo
         Up.UpdateTradData(Card.CodeID, YearMonth, Money, TradType, MerMoney)
-        TradMoney.Text = "0"
-        TradMark.Text = ""
-        LoadMonth(comDate)
     End Sub
 
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click

@@ -266,41 +266,73 @@ DoneSHTI:
     End Sub
 
     ''' <summary>选项的文字：还款笔数|刷卡笔数|先行还款|五类分配比|周五周六|今天</summary>
-    Private Function Options() As String
+    Friend Function Options() As String
         Return Join({hkbs.Text, skbs.Text, ChkPrice.Text, msTxt.Text, ybtxt.Text, cyTxt.Text, fdtxt.Text, fctxt.Text, CInt(CheckBoxX1.Checked), CInt(CheckBoxX2.Checked)}, "|")
     End Function
 
     Private Sub LoadTemplates()
-        TemplateList.Items.Clear()
+        LoadTemplates(TemplateList)
+    End Sub
+
+    ''' <summary>安排模板列入 List（TradingAP 也用）</summary>
+    Friend Shared Sub LoadTemplates(ByVal List As ComboBox)
+        List.Items.Clear()
         Dim db As New SqlitDataBase
         For Each r As DataRowView In db.SelectSql("SELECT ID,名称 FROM 安排模板 ORDER BY ID")
-            TemplateList.Items.Add(New ComboxData(CInt(r("ID")), r("名称")))
+            List.Items.Add(New ComboxData(CInt(r("ID")), r("名称")))
         Next
         db.Close()
         db.Dispose()
     End Sub
 
-    '以输入的名称保存当前选项
-    Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
-        If Trim(TemplateList.Text) = "" Then
+    ''' <summary>以 List 中输入的名称保存选项（TradingAP 也用）</summary>
+    Friend Shared Sub SaveTemplate(ByVal List As ComboBox, ByVal Values As String)
+        If Trim(List.Text) = "" Then
             MsgBox("请输入模板名称")
             Exit Sub
         End If
         Dim db As New SqlitDataBase
-        db.UpdateSql("INSERT INTO 安排模板(名称,设置) VALUES (@p0,@p1)", Trim(TemplateList.Text), Options())
+        db.UpdateSql("INSERT INTO 安排模板(名称,设置) VALUES (@p0,@p1)", Trim(List.Text), Values)
         db.Close()
         db.Dispose()
-        LoadTemplates()
+        LoadTemplates(List)
+    End Sub
+
+    ''' <summary>List 中所选模板的选项，没有选中时为 Nothing</summary>
+    Friend Shared Function TemplateOptions(ByVal List As ComboBox) As String
+        Dim Template As ComboxData = TryCast(List.SelectedItem, ComboxData)
+        If Template Is Nothing Then Return Nothing
+        Dim db As New SqlitDataBase
+        TemplateOptions = db.SelectSql("SELECT 设置 FROM 安排模板 WHERE ID=@p0", Template.Key)(0)(0)
+        db.Close()
+        db.Dispose()
+    End Function
+
+    ''' <summary>删除 List 中所选的模板</summary>
+    Friend Shared Sub DeleteTemplate(ByVal List As ComboBox)
+        Dim Template As ComboxData = TryCast(List.SelectedItem, ComboxData)
+        If Template Is Nothing Then Exit Sub
+        Dim db As New SqlitDataBase
+        db.UpdateSql("DELETE FROM 安排模板 WHERE ID=@p0", Template.Key)
+        db.Close()
+        db.Dispose()
+        LoadTemplates(List)
+    End Sub
+
+    '以输入的名称保存当前选项
+    Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
+        SaveTemplate(TemplateList, Options())
     End Sub
 
     '使用所选模板的选项
     Private Sub TemplateList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TemplateList.SelectedIndexChanged
-        Dim Template As ComboxData = TryCast(TemplateList.SelectedItem, ComboxData)
-        If Template Is Nothing Then Exit Sub
-        Dim db As New SqlitDataBase
-        Dim v() As String = Split(db.SelectSql("SELECT 设置 FROM 安排模板 WHERE ID=@p0", Template.Key)(0)(0), "|")
-        db.Close()
-        db.Dispose()
+        Dim Values As String = TemplateOptions(TemplateList)
+        If Values IsNot Nothing Then ApplyOptions(Values)
+    End Sub
+
+    ''' <summary>使用 Options 函数所给格式的选项</summary>
+    Private Sub ApplyOptions(ByVal Values As String)
+        Dim v() As String = Split(Values, "|")
         Dim Boxes() As TextBox = {hkbs, skbs, ChkPrice, msTxt, ybtxt, cyTxt, fdtxt, fctxt}
         For i As Integer = 0 To Boxes.Length - 1
             Boxes(i).Text = v(i)
@@ -309,14 +341,22 @@ DoneSHTI:
         CheckBoxX2.Checked = v(9) <> "0"
     End Sub
 
+    ''' <summary>
+    ''' 以 Options 函数所给格式的选项为卡片安排一个月，返回安排的节点（安排不成时为 Nothing）；
+    ''' TradingAP 以此使用同一安排。
+    ''' </summary>
+    Friend Function MakePlan(ByVal CardID As Long, ByVal YearMonth As Integer, ByVal Values As String) As DevComponents.AdvTree.Node
+        ApplyOptions(Values)
+        AdvTree2.Nodes.Clear()
+        LoadApDate(CardID, YearMonth)
+        If AdvTree2.Nodes.Count = 0 Then Return Nothing
+        Dim Plan As DevComponents.AdvTree.Node = AdvTree2.Nodes(0)
+        AdvTree2.Nodes.Clear()
+        Return Plan
+    End Function
+
     Private Sub ButtonItem7_Click(sender As Object, e As EventArgs) Handles ButtonItem7.Click
-        Dim Template As ComboxData = TryCast(TemplateList.SelectedItem, ComboxData)
-        If Template Is Nothing Then Exit Sub
-        Dim db As New SqlitDataBase
-        db.UpdateSql("DELETE FROM 安排模板 WHERE ID=@p0", Template.Key)
-        db.Close()
-        db.Dispose()
-        LoadTemplates()
+        DeleteTemplate(TemplateList)
     End Sub
 
     Private Sub ButtonItem8_Click(sender As Object, e As EventArgs) Handles ButtonItem8.Click

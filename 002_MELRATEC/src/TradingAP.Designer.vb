@@ -48,11 +48,6 @@ Partial Class TradingAP
         Me.ComboItem3 = New DevComponents.Editors.ComboItem()
         Me.ComboItem4 = New DevComponents.Editors.ComboItem()
         Me.ComboItem5 = New DevComponents.Editors.ComboItem()
-        Me.LabelX7 = New DevComponents.DotNetBar.LabelX()
-        Me.Dayhkbs = New DevComponents.DotNetBar.Controls.ComboBoxEx()
-        Me.ComboItem7 = New DevComponents.Editors.ComboItem()
-        Me.ComboItem9 = New DevComponents.Editors.ComboItem()
-        Me.ComboItem10 = New DevComponents.Editors.ComboItem()
         Me.LabelX16 = New DevComponents.DotNetBar.LabelX()
         Me.Dayskbs = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.ComboItem8 = New DevComponents.Editors.ComboItem()
@@ -60,6 +55,23 @@ Partial Class TradingAP
         Me.ComboItem12 = New DevComponents.Editors.ComboItem()
         Me.ComboItem13 = New DevComponents.Editors.ComboItem()
         Me.ComboItem14 = New DevComponents.Editors.ComboItem()
+        Me.LabelX32 = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX26 = New DevComponents.DotNetBar.LabelX()
+        Me.xybx = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.LabelX27 = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX29 = New DevComponents.DotNetBar.LabelX()
+        Me.SwitchButton1 = New DevComponents.DotNetBar.Controls.SwitchButton()
+        Me.LabelX30 = New DevComponents.DotNetBar.LabelX()
+        Me.TextBoxX1 = New DevComponents.DotNetBar.Controls.TextBoxX()
+        Me.LabelX31 = New DevComponents.DotNetBar.LabelX()
+        Me.CheckBoxX1 = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.CheckBoxX2 = New DevComponents.DotNetBar.Controls.CheckBoxX()
+        Me.LabelX6 = New DevComponents.DotNetBar.LabelX()
+        Me.LabelX7 = New DevComponents.DotNetBar.LabelX()
+        Me.Dayhkbs = New DevComponents.DotNetBar.Controls.ComboBoxEx()
+        Me.ComboItem7 = New DevComponents.Editors.ComboItem()
+        Me.ComboItem9 = New DevComponents.Editors.ComboItem()
+        Me.ComboItem10 = New DevComponents.Editors.ComboItem()
         Me.LabelX17 = New DevComponents.DotNetBar.LabelX()
         Me.mthkbfb = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.ComboItem6 = New DevComponents.Editors.ComboItem()
@@ -82,18 +94,6 @@ Partial Class TradingAP
         Me.ydy1 = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.LabelX22 = New DevComponents.DotNetBar.LabelX()
         Me.ydy2 = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.LabelX26 = New DevComponents.DotNetBar.LabelX()
-        Me.xybx = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.LabelX27 = New DevComponents.DotNetBar.LabelX()
-        Me.LabelX29 = New DevComponents.DotNetBar.LabelX()
-        Me.SwitchButton1 = New DevComponents.DotNetBar.Controls.SwitchButton()
-        Me.LabelX30 = New DevComponents.DotNetBar.LabelX()
-        Me.TextBoxX1 = New DevComponents.DotNetBar.Controls.TextBoxX()
-        Me.LabelX31 = New DevComponents.DotNetBar.LabelX()
-        Me.LabelX32 = New DevComponents.DotNetBar.LabelX()
-        Me.CheckBoxX1 = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.CheckBoxX2 = New DevComponents.DotNetBar.Controls.CheckBoxX()
-        Me.LabelX6 = New DevComponents.DotNetBar.LabelX()
         Me.GroupPanel4 = New DevComponents.DotNetBar.Controls.GroupPanel()
         Me.LabelX8 = New DevComponents.DotNetBar.LabelX()
         Me.msTxt = New DevComponents.DotNetBar.Controls.TextBoxX()
@@ -316,7 +316,7 @@ Partial Class TradingAP
         Me.ChkPrice1.Location = New System.Drawing.Point(265, 22)
         Me.ChkPrice1.Name = "ChkPrice1"
         Me.ChkPrice1.Size = New System.Drawing.Size(50, 23)
-        Me.ChkPrice1.Text = "1"
+        Me.ChkPrice1.Text = "100"
         '
         'LabelX12
         '
@@ -330,14 +330,14 @@ Partial Class TradingAP
         Me.ChkPrice2.Location = New System.Drawing.Point(340, 22)
         Me.ChkPrice2.Name = "ChkPrice2"
         Me.ChkPrice2.Size = New System.Drawing.Size(50, 23)
-        Me.ChkPrice2.Text = "10"
+        Me.ChkPrice2.Text = "200"
         '
         'LabelX10
         '
         Me.LabelX10.Location = New System.Drawing.Point(10, 50)
         Me.LabelX10.Name = "LabelX10"
         Me.LabelX10.Size = New System.Drawing.Size(75, 23)
-        Me.LabelX10.Text = "金额取整："
+        Me.LabelX10.Text = "还款笔数："
         '
         'hkzsws
         '
@@ -349,61 +349,34 @@ Partial Class TradingAP
         '
         'ComboItem1
         '
-        Me.ComboItem1.Text = "个位"
+        Me.ComboItem1.Text = "2"
         '
         'ComboItem2
         '
-        Me.ComboItem2.Text = "十位"
+        Me.ComboItem2.Text = "3"
         '
         'ComboItem3
         '
-        Me.ComboItem3.Text = "百位"
+        Me.ComboItem3.Text = "4"
         '
         'ComboItem4
         '
-        Me.ComboItem4.Text = "千位"
+        Me.ComboItem4.Text = "5"
         '
         'ComboItem5
         '
-        Me.ComboItem5.Text = "万位"
-        '
-        'LabelX7
-        '
-        Me.LabelX7.Location = New System.Drawing.Point(190, 50)
-        Me.LabelX7.Name = "LabelX7"
-        Me.LabelX7.Size = New System.Drawing.Size(100, 23)
-        Me.LabelX7.Text = "每天还款笔数："
-        '
-        'Dayhkbs
-        '
-        Me.Dayhkbs.Location = New System.Drawing.Point(290, 50)
-        Me.Dayhkbs.Name = "Dayhkbs"
-        Me.Dayhkbs.Size = New System.Drawing.Size(60, 23)
-        Me.Dayhkbs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.Dayhkbs.Items.AddRange(New Object() {Me.ComboItem7, Me.ComboItem9, Me.ComboItem10})
-        '
-        'ComboItem7
-        '
-        Me.ComboItem7.Text = "1"
-        '
-        'ComboItem9
-        '
-        Me.ComboItem9.Text = "2"
-        '
-        'ComboItem10
-        '
-        Me.ComboItem10.Text = "3"
+        Me.ComboItem5.Text = "6"
         '
         'LabelX16
         '
-        Me.LabelX16.Location = New System.Drawing.Point(360, 50)
+        Me.LabelX16.Location = New System.Drawing.Point(190, 50)
         Me.LabelX16.Name = "LabelX16"
-        Me.LabelX16.Size = New System.Drawing.Size(90, 23)
-        Me.LabelX16.Text = "每笔刷卡数："
+        Me.LabelX16.Size = New System.Drawing.Size(110, 23)
+        Me.LabelX16.Text = "每笔还款刷卡数："
         '
         'Dayskbs
         '
-        Me.Dayskbs.Location = New System.Drawing.Point(450, 50)
+        Me.Dayskbs.Location = New System.Drawing.Point(300, 50)
         Me.Dayskbs.Name = "Dayskbs"
         Me.Dayskbs.Size = New System.Drawing.Size(60, 23)
         Me.Dayskbs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -429,19 +402,133 @@ Partial Class TradingAP
         '
         Me.ComboItem14.Text = "5"
         '
+        'LabelX32
+        '
+        Me.LabelX32.Location = New System.Drawing.Point(370, 50)
+        Me.LabelX32.Name = "LabelX32"
+        Me.LabelX32.Size = New System.Drawing.Size(140, 23)
+        Me.LabelX32.Text = ""
+        '
+        'LabelX26
+        '
+        Me.LabelX26.Location = New System.Drawing.Point(10, 78)
+        Me.LabelX26.Name = "LabelX26"
+        Me.LabelX26.Size = New System.Drawing.Size(75, 23)
+        Me.LabelX26.Text = "余额小于："
+        '
+        'xybx
+        '
+        Me.xybx.Location = New System.Drawing.Point(85, 78)
+        Me.xybx.Name = "xybx"
+        Me.xybx.Size = New System.Drawing.Size(60, 23)
+        Me.xybx.Text = "1000"
+        '
+        'LabelX27
+        '
+        Me.LabelX27.Location = New System.Drawing.Point(148, 78)
+        Me.LabelX27.Name = "LabelX27"
+        Me.LabelX27.Size = New System.Drawing.Size(150, 23)
+        Me.LabelX27.Text = "元的卡片不安排"
+        '
+        'LabelX29
+        '
+        Me.LabelX29.Location = New System.Drawing.Point(10, 106)
+        Me.LabelX29.Name = "LabelX29"
+        Me.LabelX29.Size = New System.Drawing.Size(75, 23)
+        Me.LabelX29.Text = "提前还款："
+        '
+        'SwitchButton1
+        '
+        Me.SwitchButton1.Location = New System.Drawing.Point(85, 106)
+        Me.SwitchButton1.Name = "SwitchButton1"
+        Me.SwitchButton1.Size = New System.Drawing.Size(60, 23)
+        '
+        'LabelX30
+        '
+        Me.LabelX30.Location = New System.Drawing.Point(150, 106)
+        Me.LabelX30.Name = "LabelX30"
+        Me.LabelX30.Size = New System.Drawing.Size(75, 23)
+        Me.LabelX30.Text = "还款金额："
+        '
+        'TextBoxX1
+        '
+        Me.TextBoxX1.Location = New System.Drawing.Point(225, 106)
+        Me.TextBoxX1.Name = "TextBoxX1"
+        Me.TextBoxX1.Size = New System.Drawing.Size(70, 23)
+        Me.TextBoxX1.Text = "0"
+        '
+        'LabelX31
+        '
+        Me.LabelX31.Location = New System.Drawing.Point(298, 106)
+        Me.LabelX31.Name = "LabelX31"
+        Me.LabelX31.Size = New System.Drawing.Size(20, 23)
+        Me.LabelX31.Text = "元"
+        '
+        'CheckBoxX1
+        '
+        Me.CheckBoxX1.Location = New System.Drawing.Point(10, 137)
+        Me.CheckBoxX1.Name = "CheckBoxX1"
+        Me.CheckBoxX1.Size = New System.Drawing.Size(170, 23)
+        Me.CheckBoxX1.Text = "周五、周六不还款"
+        '
+        'CheckBoxX2
+        '
+        Me.CheckBoxX2.Location = New System.Drawing.Point(190, 137)
+        Me.CheckBoxX2.Name = "CheckBoxX2"
+        Me.CheckBoxX2.Size = New System.Drawing.Size(150, 23)
+        Me.CheckBoxX2.Text = "今天不还款"
+        '
+        'LabelX6
+        '
+        Me.LabelX6.Location = New System.Drawing.Point(400, 137)
+        Me.LabelX6.Name = "LabelX6"
+        Me.LabelX6.Size = New System.Drawing.Size(110, 23)
+        Me.LabelX6.Text = "金额单位：元"
+        '
+        'LabelX7
+        '
+        Me.LabelX7.Location = New System.Drawing.Point(10, 165)
+        Me.LabelX7.Name = "LabelX7"
+        Me.LabelX7.Size = New System.Drawing.Size(10, 10)
+        Me.LabelX7.Text = ""
+        Me.LabelX7.Visible = False
+        '
+        'Dayhkbs
+        '
+        Me.Dayhkbs.Location = New System.Drawing.Point(20, 165)
+        Me.Dayhkbs.Name = "Dayhkbs"
+        Me.Dayhkbs.Size = New System.Drawing.Size(10, 10)
+        Me.Dayhkbs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.Dayhkbs.Visible = False
+        Me.Dayhkbs.Items.AddRange(New Object() {Me.ComboItem7, Me.ComboItem9, Me.ComboItem10})
+        '
+        'ComboItem7
+        '
+        Me.ComboItem7.Text = "1"
+        '
+        'ComboItem9
+        '
+        Me.ComboItem9.Text = "2"
+        '
+        'ComboItem10
+        '
+        Me.ComboItem10.Text = "3"
+        '
         'LabelX17
         '
-        Me.LabelX17.Location = New System.Drawing.Point(10, 78)
+        Me.LabelX17.Location = New System.Drawing.Point(30, 165)
         Me.LabelX17.Name = "LabelX17"
-        Me.LabelX17.Size = New System.Drawing.Size(100, 23)
-        Me.LabelX17.Text = "每天还款比例："
+        Me.LabelX17.Size = New System.Drawing.Size(10, 10)
+        Me.LabelX17.Text = ""
+        Me.LabelX17.Visible = False
         '
         'mthkbfb
         '
-        Me.mthkbfb.Location = New System.Drawing.Point(110, 78)
+        Me.mthkbfb.Location = New System.Drawing.Point(40, 165)
         Me.mthkbfb.Name = "mthkbfb"
-        Me.mthkbfb.Size = New System.Drawing.Size(70, 23)
+        Me.mthkbfb.Size = New System.Drawing.Size(10, 10)
         Me.mthkbfb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.mthkbfb.Visible = False
         Me.mthkbfb.Items.AddRange(New Object() {Me.ComboItem6, Me.ComboItem15, Me.ComboItem16, Me.ComboItem17})
         '
         'ComboItem6
@@ -462,17 +549,19 @@ Partial Class TradingAP
         '
         'LabelX18
         '
-        Me.LabelX18.Location = New System.Drawing.Point(190, 78)
+        Me.LabelX18.Location = New System.Drawing.Point(50, 165)
         Me.LabelX18.Name = "LabelX18"
-        Me.LabelX18.Size = New System.Drawing.Size(100, 23)
-        Me.LabelX18.Text = "每笔还款比例："
+        Me.LabelX18.Size = New System.Drawing.Size(10, 10)
+        Me.LabelX18.Text = ""
+        Me.LabelX18.Visible = False
         '
         'mtdbhkbfb
         '
-        Me.mtdbhkbfb.Location = New System.Drawing.Point(290, 78)
+        Me.mtdbhkbfb.Location = New System.Drawing.Point(60, 165)
         Me.mtdbhkbfb.Name = "mtdbhkbfb"
-        Me.mtdbhkbfb.Size = New System.Drawing.Size(70, 23)
+        Me.mtdbhkbfb.Size = New System.Drawing.Size(10, 10)
         Me.mtdbhkbfb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.mtdbhkbfb.Visible = False
         Me.mtdbhkbfb.Items.AddRange(New Object() {Me.ComboItem18, Me.ComboItem19, Me.ComboItem20, Me.ComboItem21})
         '
         'ComboItem18
@@ -493,17 +582,19 @@ Partial Class TradingAP
         '
         'LabelX20
         '
-        Me.LabelX20.Location = New System.Drawing.Point(365, 78)
+        Me.LabelX20.Location = New System.Drawing.Point(70, 165)
         Me.LabelX20.Name = "LabelX20"
-        Me.LabelX20.Size = New System.Drawing.Size(75, 23)
-        Me.LabelX20.Text = "刷卡比例："
+        Me.LabelX20.Size = New System.Drawing.Size(10, 10)
+        Me.LabelX20.Text = ""
+        Me.LabelX20.Visible = False
         '
         'dbskbfb
         '
-        Me.dbskbfb.Location = New System.Drawing.Point(440, 78)
+        Me.dbskbfb.Location = New System.Drawing.Point(80, 165)
         Me.dbskbfb.Name = "dbskbfb"
-        Me.dbskbfb.Size = New System.Drawing.Size(70, 23)
+        Me.dbskbfb.Size = New System.Drawing.Size(10, 10)
         Me.dbskbfb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.dbskbfb.Visible = False
         Me.dbskbfb.Items.AddRange(New Object() {Me.ComboItem22, Me.ComboItem23, Me.ComboItem24, Me.ComboItem25})
         '
         'ComboItem22
@@ -524,114 +615,35 @@ Partial Class TradingAP
         '
         'LabelX21
         '
-        Me.LabelX21.Location = New System.Drawing.Point(10, 106)
+        Me.LabelX21.Location = New System.Drawing.Point(90, 165)
         Me.LabelX21.Name = "LabelX21"
-        Me.LabelX21.Size = New System.Drawing.Size(75, 23)
-        Me.LabelX21.Text = "单笔刷卡："
+        Me.LabelX21.Size = New System.Drawing.Size(10, 10)
+        Me.LabelX21.Text = ""
+        Me.LabelX21.Visible = False
         '
         'ydy1
         '
-        Me.ydy1.Location = New System.Drawing.Point(85, 106)
+        Me.ydy1.Location = New System.Drawing.Point(100, 165)
         Me.ydy1.Name = "ydy1"
-        Me.ydy1.Size = New System.Drawing.Size(60, 23)
-        Me.ydy1.Text = "100"
+        Me.ydy1.Size = New System.Drawing.Size(10, 10)
+        Me.ydy1.Text = ""
+        Me.ydy1.Visible = False
         '
         'LabelX22
         '
-        Me.LabelX22.Location = New System.Drawing.Point(148, 106)
+        Me.LabelX22.Location = New System.Drawing.Point(110, 165)
         Me.LabelX22.Name = "LabelX22"
-        Me.LabelX22.Size = New System.Drawing.Size(20, 23)
-        Me.LabelX22.Text = "至"
+        Me.LabelX22.Size = New System.Drawing.Size(10, 10)
+        Me.LabelX22.Text = ""
+        Me.LabelX22.Visible = False
         '
         'ydy2
         '
-        Me.ydy2.Location = New System.Drawing.Point(170, 106)
+        Me.ydy2.Location = New System.Drawing.Point(120, 165)
         Me.ydy2.Name = "ydy2"
-        Me.ydy2.Size = New System.Drawing.Size(60, 23)
-        Me.ydy2.Text = "20000"
-        '
-        'LabelX26
-        '
-        Me.LabelX26.Location = New System.Drawing.Point(240, 106)
-        Me.LabelX26.Name = "LabelX26"
-        Me.LabelX26.Size = New System.Drawing.Size(75, 23)
-        Me.LabelX26.Text = "余额小于："
-        '
-        'xybx
-        '
-        Me.xybx.Location = New System.Drawing.Point(315, 106)
-        Me.xybx.Name = "xybx"
-        Me.xybx.Size = New System.Drawing.Size(60, 23)
-        Me.xybx.Text = "1000"
-        '
-        'LabelX27
-        '
-        Me.LabelX27.Location = New System.Drawing.Point(378, 106)
-        Me.LabelX27.Name = "LabelX27"
-        Me.LabelX27.Size = New System.Drawing.Size(80, 23)
-        Me.LabelX27.Text = "元不安排"
-        '
-        'LabelX29
-        '
-        Me.LabelX29.Location = New System.Drawing.Point(10, 134)
-        Me.LabelX29.Name = "LabelX29"
-        Me.LabelX29.Size = New System.Drawing.Size(75, 23)
-        Me.LabelX29.Text = "提前还款："
-        '
-        'SwitchButton1
-        '
-        Me.SwitchButton1.Location = New System.Drawing.Point(85, 134)
-        Me.SwitchButton1.Name = "SwitchButton1"
-        Me.SwitchButton1.Size = New System.Drawing.Size(60, 23)
-        '
-        'LabelX30
-        '
-        Me.LabelX30.Location = New System.Drawing.Point(150, 134)
-        Me.LabelX30.Name = "LabelX30"
-        Me.LabelX30.Size = New System.Drawing.Size(75, 23)
-        Me.LabelX30.Text = "还款金额："
-        '
-        'TextBoxX1
-        '
-        Me.TextBoxX1.Location = New System.Drawing.Point(225, 134)
-        Me.TextBoxX1.Name = "TextBoxX1"
-        Me.TextBoxX1.Size = New System.Drawing.Size(70, 23)
-        Me.TextBoxX1.Text = "0"
-        '
-        'LabelX31
-        '
-        Me.LabelX31.Location = New System.Drawing.Point(298, 134)
-        Me.LabelX31.Name = "LabelX31"
-        Me.LabelX31.Size = New System.Drawing.Size(20, 23)
-        Me.LabelX31.Text = "元"
-        '
-        'LabelX32
-        '
-        Me.LabelX32.Location = New System.Drawing.Point(330, 134)
-        Me.LabelX32.Name = "LabelX32"
-        Me.LabelX32.Size = New System.Drawing.Size(180, 23)
-        Me.LabelX32.Text = ""
-        '
-        'CheckBoxX1
-        '
-        Me.CheckBoxX1.Location = New System.Drawing.Point(10, 165)
-        Me.CheckBoxX1.Name = "CheckBoxX1"
-        Me.CheckBoxX1.Size = New System.Drawing.Size(170, 23)
-        Me.CheckBoxX1.Text = "周五、周六不还款"
-        '
-        'CheckBoxX2
-        '
-        Me.CheckBoxX2.Location = New System.Drawing.Point(190, 165)
-        Me.CheckBoxX2.Name = "CheckBoxX2"
-        Me.CheckBoxX2.Size = New System.Drawing.Size(150, 23)
-        Me.CheckBoxX2.Text = "今天不还款"
-        '
-        'LabelX6
-        '
-        Me.LabelX6.Location = New System.Drawing.Point(400, 165)
-        Me.LabelX6.Name = "LabelX6"
-        Me.LabelX6.Size = New System.Drawing.Size(110, 23)
-        Me.LabelX6.Text = "金额单位：元"
+        Me.ydy2.Size = New System.Drawing.Size(10, 10)
+        Me.ydy2.Text = ""
+        Me.ydy2.Visible = False
         '
         'GroupPanel4
         '
@@ -733,8 +745,8 @@ Partial Class TradingAP
         '
         Me.LabelX19.Location = New System.Drawing.Point(125, 50)
         Me.LabelX19.Name = "LabelX19"
-        Me.LabelX19.Size = New System.Drawing.Size(140, 46)
-        Me.LabelX19.Text = "无此类机器的框不可用"
+        Me.LabelX19.Size = New System.Drawing.Size(140, 60)
+        Me.LabelX19.Text = "无此类机器的框不可用；点击此处按机器平均分配"
         '
         'GroupPanel2
         '
@@ -789,8 +801,8 @@ Partial Class TradingAP
         '
         Me.LabelX25.Location = New System.Drawing.Point(450, 22)
         Me.LabelX25.Name = "LabelX25"
-        Me.LabelX25.Size = New System.Drawing.Size(200, 23)
-        Me.LabelX25.Text = ""
+        Me.LabelX25.Size = New System.Drawing.Size(230, 23)
+        Me.LabelX25.Text = "为选中的卡片刷卡"
         '
         'ButtonX3
         '
@@ -842,7 +854,7 @@ Partial Class TradingAP
         Me.ButtonX4.Location = New System.Drawing.Point(233, 668)
         Me.ButtonX4.Name = "ButtonX4"
         Me.ButtonX4.Size = New System.Drawing.Size(110, 35)
-        Me.ButtonX4.Text = "保存安排"
+        Me.ButtonX4.Text = "复制安排"
         Me.ButtonX4.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         '
         'ButtonX5
@@ -859,7 +871,6 @@ Partial Class TradingAP
         Me.TempLateList.Name = "TempLateList"
         Me.TempLateList.Size = New System.Drawing.Size(150, 23)
         Me.TempLateList.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.TempLateList.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         '
         'ButtonX6
         '
@@ -963,7 +974,7 @@ Partial Class TradingAP
         Me.ButtonItem8.Name = "ButtonItem8"
         Me.ButtonItem8.Text = "安排此卡"
         Me.ButtonItem10.Name = "ButtonItem10"
-        Me.ButtonItem10.Text = "查看交易"
+        Me.ButtonItem10.Text = "交易管理"
         Me.ButtonItem11.Name = "ButtonItem11"
         Me.ButtonItem11.Text = "刷新"
         Me.ButtonItem9.Name = "ButtonItem9"
@@ -984,7 +995,7 @@ Partial Class TradingAP
         Me.ButtonItem2.Name = "ButtonItem2"
         Me.ButtonItem2.Text = "收起全部"
         Me.ButtonItem5.Name = "ButtonItem5"
-        Me.ButtonItem5.Text = "删除此行"
+        Me.ButtonItem5.Text = "删除此项"
         Me.ContextMenuBar2.SetContextMenuEx(Me.AdvTree2, Me.ButtonItem7)
         '
         'ContextMenuBar3
