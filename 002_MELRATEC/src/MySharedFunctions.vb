@@ -9,4 +9,16 @@ Public Module MySharedFunctions
         Dim Unit As Double = 10 ^ n
         Return Math.Floor(Value / Unit) * Unit
     End Function
+
+    ''' <summary>月份（选中本月）与销售列表，如 TradingAP 加载时所做</summary>
+    Public Sub LoadMonthAndSales(ByVal MonthCombox As ComboBox, ByVal SalesBox As ComboBox)
+        MonthCombox.DataSource = New MonthData().List
+        MonthCombox.DisplayMember = "Text"
+        MonthCombox.ValueMember = "Key"
+        If MonthCombox.Items.Count > 0 Then MonthCombox.SelectedIndex = MonthCombox.Items.Count - 1
+        SalesBox.DataSource = New ShowSalse().List1
+        SalesBox.DisplayMember = "Text"
+        SalesBox.ValueMember = "strkey"
+        If SalesBox.Items.Count > 0 Then SalesBox.SelectedIndex = 0
+    End Sub
 End Module

@@ -8,14 +8,7 @@ Public Class Settlement
     End Sub
 
     Private Sub Settlement_Load(sender As Object, e As EventArgs) Handles Me.Load
-        MonthCombox.DataSource = New MonthData().List
-        MonthCombox.DisplayMember = "Text"
-        MonthCombox.ValueMember = "Key"
-        If MonthCombox.Items.Count > 0 Then MonthCombox.SelectedIndex = MonthCombox.Items.Count - 1
-        SalesBox.DataSource = New ShowSalse().List1
-        SalesBox.DisplayMember = "Text"
-        SalesBox.ValueMember = "strkey"
-        If SalesBox.Items.Count > 0 Then SalesBox.SelectedIndex = 0
+        LoadMonthAndSales(MonthCombox, SalesBox)
         jsType.SelectedIndex = 0
         jsDates.Value = Today
     End Sub

@@ -175,14 +175,7 @@ DoneSHTI:
     Dim comDate As Date
 
     Private Sub TradAP1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        MonthCombox.DataSource = New MonthData().List
-        MonthCombox.DisplayMember = "Text"
-        MonthCombox.ValueMember = "Key"
-        If MonthCombox.Items.Count > 0 Then MonthCombox.SelectedIndex = MonthCombox.Items.Count - 1
-        SalesBox.DataSource = New ShowSalse().List1
-        SalesBox.DisplayMember = "Text"
-        SalesBox.ValueMember = "strkey"
-        If SalesBox.Items.Count > 0 Then SalesBox.SelectedIndex = 0
+        LoadMonthAndSales(MonthCombox, SalesBox)
         LoadPos()
         LoadTemplates()
     End Sub

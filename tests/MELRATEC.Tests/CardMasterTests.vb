@@ -11,9 +11,7 @@ Public Class CardMasterTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-            f.Dispose()
-        Next
+        CloseForms()
     End Sub
 
     Private Function Cell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As String) As Object

@@ -8,9 +8,7 @@ Public Class FormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-            f.Dispose()
-        Next
+        CloseForms()
     End Sub
 
     <Fact>

@@ -43,6 +43,13 @@ Public Module TestData
         Return CType(Owner.GetType().GetField(Name, Flags).GetValue(Owner), T)
     End Function
 
+    ''' <summary>Closes every open form, the last opened first.</summary>
+    Public Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
     ''' <summary>Lets the forms work until Done is true, for at most five seconds.</summary>
     Public Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
         Dim Until As Date = Now.AddSeconds(5)

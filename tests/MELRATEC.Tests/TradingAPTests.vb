@@ -17,9 +17,7 @@ Public Class TradingAPTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-            f.Dispose()
-        Next
+        CloseForms()
     End Sub
 
     Private Function Tree(ByVal Name As String) As AdvTree
