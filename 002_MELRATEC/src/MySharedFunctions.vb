@@ -21,4 +21,14 @@ Public Module MySharedFunctions
         SalesBox.ValueMember = "strkey"
         If SalesBox.Items.Count > 0 Then SalesBox.SelectedIndex = 0
     End Sub
+
+    ''' <summary>把 100 平均分给可用的分配比框，余数归第一个</summary>
+    Public Sub SplitShares(ByVal Boxes() As TextBox)
+        Dim Used As List(Of TextBox) = Boxes.Where(Function(b) b.Enabled).ToList()
+        If Used.Count = 0 Then Exit Sub
+        For Each b As TextBox In Used
+            b.Text = 100 \ Used.Count
+        Next
+        Used(0).Text = 100 - (100 \ Used.Count) * (Used.Count - 1)
+    End Sub
 End Module

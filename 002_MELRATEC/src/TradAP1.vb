@@ -186,19 +186,12 @@ DoneSHTI:
         Dim Boxes() As TextBox = {msTxt, ybtxt, cyTxt, fdtxt, fctxt}
         Dim Counts() As Integer = {Pos.msType, Pos.ybType, Pos.cyType, Pos.fdType, Pos.fcType}
         Dim Notes() As Label = {LabelX19, LabelX20, LabelX21, LabelX22, LabelX23}
-        Dim Kinds As Integer = Counts.Count(Function(n) n > 0)
-        Dim Rest As Integer = 100
-        For i As Integer = 4 To 0 Step -1
+        For i As Integer = 0 To 4
             Boxes(i).Enabled = Counts(i) > 0
             Notes(i).Text = Counts(i) & " 台"
-            If Counts(i) = 0 Then
-                Boxes(i).Text = 0
-            Else
-                Kinds -= 1
-                Boxes(i).Text = If(Kinds = 0, Rest, 100 \ Counts.Count(Function(n) n > 0))
-                Rest -= Boxes(i).Text
-            End If
+            Boxes(i).Text = 0
         Next
+        SplitShares(Boxes)
     End Sub
 
     '读取所选月份与销售的卡片

@@ -75,12 +75,7 @@ Partial Public Class TradingAP
     End Function
 
     Private Sub EvenShares()
-        Dim Used As List(Of TextBox) = New TextBox() {msTxt, ybtxt, cyTxt, fdtxt, fctxt}.Where(Function(b) b.Enabled).ToList()
-        If Used.Count = 0 Then Exit Sub
-        For Each b As TextBox In Used
-            b.Text = 100 \ Used.Count
-        Next
-        Used(0).Text = 100 - (100 \ Used.Count) * (Used.Count - 1)
+        SplitShares({msTxt, ybtxt, cyTxt, fdtxt, fctxt})
     End Sub
 
     '重新读取机器
