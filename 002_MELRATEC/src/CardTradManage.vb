@@ -25,9 +25,7 @@ Public Class CardTradManage
         YearMonth = FormatDate.DateNum(comDate) \ 100
         DateTimeInput2.Value = comDate
         Card = New CardInfo().Gets(CardID)
-        '第一次读取时建立当月的帐，再读取一次得到帐中的数据
         Dim Trad As TradProperties = New TradInfo().Gets(CardID, YearMonth, comDate)
-        Trad = New TradInfo().Gets(CardID, YearMonth, comDate)
         Me.Text = NumberFilt.NumFilt(CardID, " ") & " " & Card.MasterName & " " & comDate.Year & "年" & comDate.Month & "月的交易"
         ShowCard()
         Dim Dates As ZdhkProperties = New ZdhkCalc().Calc(comDate, Card.zdDay, Card.hkDay)

@@ -353,7 +353,8 @@ DoneSHTI:
 
     ''' <summary>
     ''' 按五类机器的分配比抽出一类，再从该类机器中抽出一台，返回 "金额,机器ID,商户名称"。
-    ''' 金额不超过 Money：2000 以下刷去全部（留 1 到 9 元），否则刷去四到七成。
+    ''' 金额不超过 Money：刷卡笔数为 0 时，2000 以下刷去全部（留 1 到 9 元），否则刷去四到七成；
+    ''' 否则刷卡笔数平分给各还款日（余数归前几天），APDay 还差几笔就刷去 Money 的约几分之一，最后一笔留 1 到 9 元。
     ''' </summary>
     Private Function GetPos(ByVal Money As Double, ByVal APDay As Date) As String
         Dim Shares() As Double = {Val(msTxt.Text), Val(ybtxt.Text), Val(cyTxt.Text), Val(fdtxt.Text), Val(fctxt.Text)}
@@ -369,7 +370,24 @@ DoneSHTI:
         db.Close()
         db.Dispose()
         Dim Amount As Double
-        If Money <= 2000 Then
+        Dim Need As Integer = 0
+        If Val(skbs.Text) > 0 Then
+            '之前的还款日数，与 APDay 最后一笔还款之后已有的刷卡笔数（先行还款的刷卡不计）
+            Dim PastDays As New List(Of Date), Done As Integer = 0
+            For Each r As DataRow In SHDateTable.DataTable.Rows
+                If r("APType") = "还款" AndAlso r("APDay") = APDay Then
+                    Done = 0
+                ElseIf r("APType") = "还款" AndAlso r("APDay") < APDay AndAlso Not PastDays.Contains(r("APDay")) Then
+                    PastDays.Add(r("APDay"))
+                ElseIf r("APType") = "刷卡" AndAlso r("APDay") = APDay Then
+                    Done += 1
+                End If
+            Next
+            Need = Val(skbs.Text) \ Val(hkbs.Text) + If(PastDays.Count < Val(skbs.Text) Mod Val(hkbs.Text), 1, 0) - Done
+        End If
+        If Need > 1 Then
+            Amount = ConversionInt(Money / Need * PosRandom.Next(80, 121) / 100, 0)
+        ElseIf Money <= 2000 OrElse Val(skbs.Text) > 0 Then
             Amount = Money - PosRandom.Next(1, 10)
             If Amount <= 0 Then Amount = Money
         Else

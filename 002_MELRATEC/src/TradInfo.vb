@@ -18,8 +18,8 @@ Public Class TradInfo
         GetData.MasterID = TradData(0)("客户ID")
         GetData.MasterName = TradData(0)("客户姓名")
         GetData.AgentID = TradData(0)("AgentID")
-        GetData.AgentName = TradData(0)("代理姓名")
-        GetData.AgentRate = TradData(0)("收费")
+        GetData.AgentName = TradData(0)("代理姓名") & ""
+        GetData.AgentRate = Val(TradData(0)("收费") & "")
         GetData.ReturnCount = TradData(0)("需还款额度")
         If TradData(0)("zid") = -1 Then
             ' Check again before inserting, so a second ledger row for the same card and month is
@@ -27,6 +27,7 @@ Public Class TradInfo
             Dim TData As DataView = db.SelectSql("SELECT ID FROM 交易帐表 Where 卡号=" & CardID & " and 交易年月=" & YearMonth)
             If TData.Count = 0 Then
                 db.UpdateSql("INSERT INTO 交易帐表(编号,卡号,已还金额,已刷金额,还款额度,交易年月,刷卡笔数,交易成本,交易收益,还款状态,客户ID,代理ID,交易备注) values ('" & Replace(TradData(0)("编号") & "", "'", "''") & "'," & TradData(0)("卡号") & ",0,0," & TradData(0)("还款额度") & "," & YearMonth & ",0,0,0,0," & TradData(0)("客户ID") & "," & TradData(0)("AgentID") & ",'" & Replace(TradData(0)("备注") & "", "'", "''") & "')")
+                GetData.ReturnCount = TradData(0)("还款额度")
             End If
         End If
         GetData.zdDay = DateAdd(DateInterval.Day, TradData(0)("帐单日"), ComDate)

@@ -80,7 +80,11 @@ Partial Public Class TradingAP
 
     '重新读取机器
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        For Each Box As TextBox In {msTxt, ybtxt, cyTxt, fdtxt, fctxt}
+            Box.Enabled = True
+        Next
         LoadPos()
+        EvenShares()
     End Sub
 
     '不试卡时不用试卡金额
@@ -89,7 +93,7 @@ Partial Public Class TradingAP
         ChkPrice2.Enabled = chkCard.SelectedIndex <> 1
     End Sub
 
-    Private Sub Dayskbs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Dayskbs.SelectedIndexChanged
+    Private Sub Dayskbs_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Dayskbs.SelectedIndexChanged, hkzsws.SelectedIndexChanged
         LabelX32.Text = "共还款 " & Val(hkzsws.Text) & " 笔，刷卡 " & Val(hkzsws.Text) * Val(Dayskbs.Text) & " 笔"
     End Sub
 

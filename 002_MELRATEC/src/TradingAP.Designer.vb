@@ -746,7 +746,7 @@ Partial Class TradingAP
         Me.LabelX19.Location = New System.Drawing.Point(125, 50)
         Me.LabelX19.Name = "LabelX19"
         Me.LabelX19.Size = New System.Drawing.Size(140, 60)
-        Me.LabelX19.Text = "无此类机器的框不可用；点击此处按机器平均分配"
+        Me.LabelX19.Text = "无此类机器的框不可用；点击本框内的空白处按机器平均分配"
         '
         'GroupPanel2
         '

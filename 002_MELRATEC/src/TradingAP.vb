@@ -211,7 +211,8 @@ Partial Public Class TradingAP
     End Sub
 
     Private Sub LoadCardMaster()
-        ListCards(AdvTree1, AgentID, YearDay, comDate)
+        '列表交给界面线程填写
+        If Not IsDisposed Then Me.Invoke(New MethodInvoker(Sub() ListCards(AdvTree1, AgentID, YearDay, comDate)))
     End Sub
 
     ''' <summary>

@@ -39,8 +39,9 @@ Public Class DataClassesTests
     End Sub
 
     <Fact>
-    Public Sub TradInfoGetsAddsTheMonthLedgerRowOnce()
+    Public Sub TradInfoGetsAddsTheMonthLedgerRowOnceAndReadsACustomerWithoutAgent()
         Dim Trad As TradProperties = New TradInfo().Gets(TestData.Card1, 201603, #3/1/2016#)
+        Assert.Equal(5000.0, Trad.ReturnCount)
         Assert.Equal("王五", Trad.MasterName)
         Assert.Equal("张三", Trad.AgentName)
         Assert.Equal(200.0, Trad.AgentRate)
@@ -51,6 +52,10 @@ Public Class DataClassesTests
         Assert.Equal(5000.0, Trad.ReturnCount)
         Assert.Equal(1L, TestData.Scalar("SELECT COUNT(*) FROM 交易帐表 WHERE 卡号=@p0 AND 交易年月=201603", TestData.Card1))
         Assert.Equal(#4/8/2016#, New TradInfo().Gets(TestData.Card2, 201603, #3/1/2016#).hkDay)
+        TestData.Scalar("UPDATE 卡主列表 SET 代理ID=0 WHERE ID=1")
+        Trad = New TradInfo().Gets(TestData.Card1, 201604, #4/1/2016#)
+        Assert.Equal("", Trad.AgentName)
+        Assert.Equal(0.0, Trad.AgentRate)
     End Sub
 
     <Fact>

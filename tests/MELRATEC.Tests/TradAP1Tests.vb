@@ -44,17 +44,20 @@ Public Class TradAP1Tests
     End Sub
 
     <Fact>
-    Public Sub ThePlansRepaymentsAddUpAndEachDaysSwipesFollowIt()
+    Public Sub ThePlansRepaymentsAddUpAndItsSwipesFollowTheAskedCountAndEachDay()
+        Box("hkbs").Text = "4"
+        Box("skbs").Text = "8"
         Member(Of Button)(Plan, "ButtonX2").PerformClick()
         Dim Rows As DataRow() = Lines()
         Assert.Equal(13000D, Sum(Rows, "还款"))
-        Assert.Equal(3, Rows.Count(Function(r) r("APType") = "还款"))
+        Assert.Equal(4, Rows.Count(Function(r) r("APType") = "还款"))
+        Assert.Equal(8, Rows.Count(Function(r) r("APType") = "刷卡"))
         For Each Day In Rows.GroupBy(Function(r) CDate(r("APDay")))
             Dim Gap As Decimal = Sum(Day, "还款") - Sum(Day, "刷卡")
             Assert.InRange(Gap, 1D, 9D)
         Next
         Assert.False(Member(Of DevComponents.DotNetBar.ExpandablePanel)(Plan, "ExpandablePanel1").Expanded)
-        Assert.StartsWith("还款 3 笔，共 13000 元", Box("jyhkbs").Text)
+        Assert.StartsWith("还款 4 笔，共 13000 元；刷卡 8 笔", Box("jyhkbs").Text)
     End Sub
 
     <Fact>

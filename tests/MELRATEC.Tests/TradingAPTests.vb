@@ -55,6 +55,19 @@ Public Class TradingAPTests
     End Sub
 
     <Fact>
+    Public Sub ReloadingTheMachinesFollowsTheKindsThatHaveOne()
+        TestData.Scalar("DELETE FROM 商户列表 WHERE 类型='fc'")
+        Dim Reload = Sub() Box("PictureBox1").GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Box("PictureBox1"), {EventArgs.Empty})
+        Reload()
+        Assert.False(Box("fctxt").Enabled)
+        Assert.Equal("25", Box("msTxt").Text)
+        TestData.Scalar("INSERT INTO 商户列表(商户名称,类型,费率) VALUES ('花店','fc',0.5)")
+        Reload()
+        Assert.True(Box("fctxt").Enabled)
+        Assert.Equal({"20", "20", "20", "20", "20"}, {"msTxt", "ybtxt", "cyTxt", "fdtxt", "fctxt"}.Select(Function(b) Box(b).Text).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ArrangingTheChosenCardBuildsTheOnePlan()
         Tree("AdvTree1").SelectedNode = Tree("AdvTree1").Nodes(0)
         Click("ButtonX2")
@@ -94,8 +107,8 @@ Public Class TradingAPTests
 
     <Fact>
     Public Sub OptionsSavedAsATemplateComeBackAndNoTestDisablesItsAmounts()
-        Member(Of ComboBox)(Plans, "hkzsws").SelectedIndex = 3
         Member(Of ComboBox)(Plans, "Dayskbs").SelectedIndex = 1
+        Member(Of ComboBox)(Plans, "hkzsws").SelectedIndex = 3
         Assert.Equal("共还款 5 笔，刷卡 10 笔", Box("LabelX32").Text)
         Member(Of ComboBox)(Plans, "TempLateList").Text = "五笔"
         Click("ButtonX6")
