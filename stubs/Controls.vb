@@ -105,8 +105,12 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits DataGridView
     End Class
 
+    ''' <summary>A column that only shows its text.</summary>
     Public Class DataGridViewLabelXColumn
         Inherits DataGridViewTextBoxColumn
+        Public Sub New()
+            [ReadOnly] = True
+        End Sub
     End Class
 
     Public Class DataGridViewComboBoxExColumn

@@ -102,6 +102,11 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property MonthCalendar As New MonthCalendarItem
         Public Property Style As eDotNetBarStyle
 
+        ''' <summary>Shows the short date unless told otherwise.</summary>
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

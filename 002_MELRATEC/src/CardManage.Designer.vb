@@ -689,6 +689,7 @@ Partial Class CardManage
         Me.ButtonX2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
         Me.ButtonX2.TabIndex = 26
         Me.ButtonX2.Text = "关闭"
+        Me.ButtonX2.Visible = False
         '
         'BankList
         '

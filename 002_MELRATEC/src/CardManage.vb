@@ -77,7 +77,6 @@ Public Class CardManage
         ' layout.
         DataGridViewX1.Size = New Point(DataGridViewX1.Size.Width, DataGridViewX1.Size.Height - 120)
         DataGridViewX1.Location = New Point(0, DataGridViewX1.Location.Y + 120)
-        ButtonItem9.Visible = False
     End Sub
 
     Private Sub DataGridViewX1_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridViewX1.CellMouseDown
@@ -274,6 +273,5 @@ Public Class CardManage
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
         DataGridViewX1.Size = New Point(DataGridViewX1.Size.Width, DataGridViewX1.Size.Height + 120)
         DataGridViewX1.Location = New Point(0, DataGridViewX1.Location.Y - 120)
-        ButtonItem9.Visible = True
     End Sub
 End Class

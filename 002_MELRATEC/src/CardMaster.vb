@@ -142,6 +142,11 @@ Partial Public Class CardMaster
         Return SuperDataGrid.CurrentRow.Cells(Field).Value
     End Function
 
+    '有效期显示为 yyyy-MM，与 CardManage 相同
+    Private Sub SuperGridControl1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles SuperGridControl1.CellFormatting
+        If SuperGridControl1.Columns(e.ColumnIndex).Name = "有效期" AndAlso Not IsDBNull(e.Value) Then e.Value = FormatDate.NumToDate(e.Value, 7) : e.FormattingApplied = True
+    End Sub
+
     Private Sub SuperDataGrid_SelectionChanged(sender As Object, e As EventArgs) Handles SuperDataGrid.SelectionChanged
         If SuperDataGrid.DataSource IsNot Nothing Then ShowCardList()
     End Sub
@@ -190,6 +195,14 @@ Partial Public Class CardMaster
             MsgBox("帐单日和还款日必须填写，且为数字")
             Exit Sub
         End If
+        If Not IsNumeric(edBox.Text) Then
+            MsgBox("信用额度必须填写，且为数字")
+            Exit Sub
+        End If
+        If Not IsNumeric(hkedBox.Text) Then
+            MsgBox("还款金额必须填写，且为数字")
+            Exit Sub
+        End If
         Dim db As New SqlitDataBase
         If db.SelectSql("SELECT CID FROM 卡片列表 WHERE 卡号=@p0 AND 客户ID=@p1", CDec(CardBox.Text), SelectedMaster("ID")).Count > 0 Then
             MsgBox("此卡号已存在！")
@@ -234,6 +247,7 @@ Partial Public Class CardMaster
     Private Sub ButtonItem5_Click(sender As Object, e As EventArgs) Handles ButtonItem5.Click
         If SuperGridControl1.CurrentRow Is Nothing Then Exit Sub
         Dim f As New CardTradManage(SuperGridControl1.CurrentRow.Cells("卡号").Value)
+        AddHandler f.FormClosed, Sub() If Not IsDisposed Then LoadMasterList("")
         f.Show()
     End Sub
 

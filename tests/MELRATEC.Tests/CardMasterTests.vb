@@ -24,6 +24,7 @@ Public Class CardMasterTests
         Assert.Equal("张三", Cell(Master.SuperDataGrid, 0, "销售"))
         Assert.Equal(8000.0, Cell(Master.SuperDataGrid, 0, "还款总额"))
         Assert.Equal(2, Master.SuperGridControl1.Rows.Count)
+        Assert.Equal("2020-11", Master.SuperGridControl1.Rows(0).Cells("有效期").FormattedValue)
         Master.SuperDataGrid.CurrentCell = Master.SuperDataGrid.Rows(1).Cells("姓名")
         Assert.Equal(0, Master.SuperGridControl1.Rows.Count)
     End Sub
@@ -84,7 +85,9 @@ Public Class CardMasterTests
         Dim Cards As CardManage = Application.OpenForms.OfType(Of CardManage).Single()
         Assert.StartsWith("王五 的卡片列表", Cards.Text)
         Master.ButtonItem5.RaiseClick()
-        Assert.Single(Application.OpenForms.OfType(Of CardTradManage))
+        TestData.Scalar("UPDATE 卡片列表 SET 卡号=1234 WHERE 卡号=@p0", TestData.Card1)
+        Application.OpenForms.OfType(Of CardTradManage).Single().Close()
+        Assert.Equal(1234L, Cell(Master.SuperGridControl1, 0, "卡号"))
     End Sub
 
     <Fact>
@@ -96,18 +99,12 @@ Public Class CardMasterTests
     End Sub
 
     <Fact>
-    Public Sub CardManageSavesAnEditedCellAndShowsOrHidesItsAddPanel()
+    Public Sub CardManageSavesAnEditedCellAndRefreshes()
         Master.ButtonItem2.RaiseClick()
         Dim Cards As CardManage = Application.OpenForms.OfType(Of CardManage).Single()
         Cards.DataGridViewX1.CurrentCell = Cards.DataGridViewX1.Rows(0).Cells(Cards.还款额度.Index)
         Cards.DataGridViewX1.Rows(0).Cells(Cards.还款额度.Index).Value = "6000"
         Assert.Equal(6000.0, TestData.Scalar("SELECT 还款额度 FROM 卡片列表 WHERE 卡号=@p0", TestData.Card1))
-        Dim Top As Integer = Cards.DataGridViewX1.Top
-        Cards.ButtonX2.PerformClick()
-        Assert.Equal(Top - 120, Cards.DataGridViewX1.Top)
-        Assert.True(Cards.ButtonItem9.Visible)
-        Cards.ButtonItem9.RaiseClick()
-        Assert.Equal(Top, Cards.DataGridViewX1.Top)
         TestData.Scalar("DELETE FROM 卡片列表 WHERE 卡号=@p0", TestData.Card2)
         Cards.ButtonItem8.RaiseClick()
         Assert.Equal(1, Cards.DataGridViewX1.Rows.Count)
