@@ -5,14 +5,14 @@ Public Class CardInfo
         Dim dv As DataView
         dv = sdb.SelectSql("SELECT * FROM 卡片列表 Where 卡号=" & CardID)
         ' With no matching card, an empty CardProperties is returned.
-        If dv.Count = 0 Then Return tcp
+        If dv.Count = 0 Then sdb.Close() : sdb.Dispose() : Return tcp
         tcp.AgentID = dv(0).Item("代理ID")
         tcp.AgentName = dv(0).Item("代理名字")
         tcp.Bank = dv(0).Item("所属银行")
         tcp.Carded = dv(0).Item("卡片额度")
         tcp.CardID = dv(0).Item("卡号")
         tcp.CID = dv(0).Item("CID")
-        tcp.CodeID = dv(0).Item("编号")
+        tcp.CodeID = dv(0).Item("编号") & ""
         tcp.hkDay = dv(0).Item("还款日")
         tcp.hked = dv(0).Item("还款额度")
         tcp.MasterID = dv(0).Item("客户ID")
@@ -38,7 +38,7 @@ Public Class CardInfo
         ' The left join keeps the card when that month has no transaction row, and ifnull makes
         ' the repaid amount 0.
         dv = sdb.SelectSql("SELECT a.*,ifnull(b.已还金额,0) 已还金额 FROM 卡片列表 a left join 交易帐表 b on a.卡号=b.卡号 and b.交易年月=" & YearMonth & " Where a.卡号=" & CardID)
-        If dv.Count = 0 Then Return tcp
+        If dv.Count = 0 Then sdb.Close() : sdb.Dispose() : Return tcp
         tcp.AgentID = dv(0).Item("代理ID")
         tcp.AgentName = dv(0).Item("代理名字")
         tcp.Bank = dv(0).Item("所属银行")
@@ -66,7 +66,7 @@ Public Class CardInfo
             tcp.hkDay = hkMonthDays
         End If
         tcp.zdDate = Left(YearMonth, 4) & "-" & Mid(YearMonth, 5) & "-01"
-        tcp.zdDate = DateAdd(DateInterval.Day, tcp.zdDay, tcp.zdDate)
+        tcp.zdDate = DateAdd(DateInterval.Day, tcp.zdDay - 1, tcp.zdDate)
         ' A due day earlier than the billing day falls in the next month. For example, billing day
         ' 25 with due day 10 gives the 10th of the next month.
         If tcp.hkDay < tcp.zdDay Then

@@ -24,7 +24,7 @@ Partial Public Class CardMaster
 
             ' The template's first row of Sheet1 holds the column headers that the generated
             ' INSERT statements refer to.
-            Dim ConnectionString As String = " Provider = Microsoft.ACE.OLEDB.12.0 ; Data Source =" + Application.StartupPath + "\Xls\客户登记信息表-" + Format(Today(), "yyyyMMdd") + ".xlsx;Extended Properties=Excel 8.0"
+            Dim ConnectionString As String = " Provider = Microsoft.ACE.OLEDB.12.0 ; Data Source =" + Application.StartupPath + "\Xls\客户登记信息表-" + Format(Today(), "yyyyMMdd") + ".xlsx;Extended Properties=Excel 12.0 Xml"
             Dim Imp_xls As New OleDb.OleDbConnection(ConnectionString)
             Dim oledbstr As String
             oledbstr = "select * from [Sheet1$]"

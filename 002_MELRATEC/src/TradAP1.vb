@@ -20,6 +20,7 @@ Partial Public Class TradAP1
         ApCardProperties = CardInfo.Gets(CardID, YearMonth)
         If SHDateTable IsNot Nothing Then SHDateTable = Nothing
         If ApCardProperties.ApMoney < 1000 Then MsgBox("可按排的金额小于1000，无法安排！", MsgBoxStyle.OkOnly, Nothing) : Exit Sub
+        If Not IsNumeric(Me.hkbs.Text) Or Not IsNumeric(Me.skbs.Text) Or Not IsNumeric(Me.ChkPrice.Text) Then MsgBox("还款笔数、刷卡笔数与先行还款必须填写，且为数字", MsgBoxStyle.OkOnly, Nothing) : Exit Sub
         If Me.skbs.Text > 0 Then
             If Val(Me.hkbs.Text) > Val(Me.skbs.Text) Then
                 MsgBox("刷卡笔数必须大于笔数！", MsgBoxStyle.OkOnly, Nothing)
@@ -27,7 +28,7 @@ Partial Public Class TradAP1
             End If
         End If
         ' The five machine ratios must add up to exactly 100.
-        If Int(Me.msTxt.Text) + Int(Me.ybtxt.Text) + Int(Me.cyTxt.Text) + Int(Me.fdtxt.Text) + Int(Me.fctxt.Text) <> 100 Then
+        If Int(Val(Me.msTxt.Text)) + Int(Val(Me.ybtxt.Text)) + Int(Val(Me.cyTxt.Text)) + Int(Val(Me.fdtxt.Text)) + Int(Val(Me.fctxt.Text)) <> 100 Then
             MsgBox("机器分配比加起来必须等于100%", MsgBoxStyle.OkOnly, Nothing)
             Exit Sub
         End If
@@ -59,7 +60,7 @@ Partial Public Class TradAP1
             While fmark <= (DCount - Me.hkbs.Text)
 ln1:
                 Dim r1 As New Random : Dim Rn As Integer
-                Rn = r1.Next(0, rows_isAP.Count - 1)
+                Rn = r1.Next(0, rows_isAP.Count)
                 ' Indexes already chosen are kept in NoHK as "[n]", and a repeat draws again.
                 If InStr(NoHK, "[" & Rn & "]") = 0 Then rows_isAP(Rn)("isAP") = "0" : NoHK &= "[" & Rn & "]" Else GoTo ln1
                 fmark += 1
@@ -75,7 +76,8 @@ ln1:
         Dim CardType As Double = 0
         Dim PartMoney As Double = 0
         For Each r In rows
-            If Me.hkbs.Text = 1 And DCount = 1 Then r("APMoney") = BeforeMoney : Exit For
+            ' A single repayment day also takes the advance repayment, marked as on the first day below.
+            If rows.Count = 1 Then r("APMoney") = BeforeMoney + ChkPrice.Text : r("isAP") = "2" : Exit For
             ' The last usable row takes whatever remains, so the day amounts always add up to
             ' ApMoney.
             If Rh = rows.Count - 1 Then r("APMoney") = BeforeMoney : Exit For '到了最后一行循环全部刷掉

@@ -30,7 +30,7 @@ Public Class TradInfo
                 GetData.ReturnCount = TradData(0)("还款额度")
             End If
         End If
-        GetData.zdDay = DateAdd(DateInterval.Day, TradData(0)("帐单日"), ComDate)
+        GetData.zdDay = DateAdd(DateInterval.Day, TradData(0)("帐单日") - 1, ComDate)
         ' A repayment day earlier than the statement day falls in the next month. For example,
         ' with statement 20 and repayment 8, the date is ComDate plus 7 days, then one month on.
         If TradData(0)("还款日") < TradData(0)("帐单日") Then

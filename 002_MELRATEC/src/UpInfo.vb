@@ -37,17 +37,20 @@ Public Class UpInfo
 
     Public Sub UpdateTradData(ByVal CardCode As String, ByVal YearMonth As Integer, ByVal TradMoney As Double, ByVal TradType As String, ByVal MerMoney As Double)
         Dim db As New SqlitDataBase
-        ' Any TradType other than 还款 counts as a swipe and adds MerMoney to the cost.
-        If TradType = "还款" Then
-            ' With no row for this code and month, nothing is updated. TradInfo.Gets creates that
-            ' row.
-            db.UpdateSql("Update 交易帐表 SET 已还金额=已还金额 + " & TradMoney & ",还款笔数=还款笔数+1 where 编号='" & Replace(CardCode, "'", "''") & "' and 交易年月=" & YearMonth)
-        Else
-            db.UpdateSql("Update 交易帐表 set 已刷金额=已刷金额 + " & TradMoney & ",交易成本=交易成本+" & MerMoney & ",刷卡笔数=刷卡笔数+1 where 编号='" & Replace(CardCode, "'", "''") & "' and 交易年月=" & YearMonth)
-        End If
-        UpCardDataTable.Update(TableName.TradManageTable)
-        UpCardDataTable.Update(TableName.TradRecordTable)
-        db.Close()
-        db.Dispose()
+        Try
+            ' Any TradType other than 还款 counts as a swipe and adds MerMoney to the cost.
+            If TradType = "还款" Then
+                ' With no row for this code and month, nothing is updated. TradInfo.Gets creates that
+                ' row.
+                db.UpdateSql("Update 交易帐表 SET 已还金额=已还金额 + " & TradMoney & ",还款笔数=还款笔数+1 where 编号='" & Replace(CardCode, "'", "''") & "' and 交易年月=" & YearMonth)
+            Else
+                db.UpdateSql("Update 交易帐表 set 已刷金额=已刷金额 + " & TradMoney & ",交易成本=交易成本+" & MerMoney & ",刷卡笔数=刷卡笔数+1 where 编号='" & Replace(CardCode, "'", "''") & "' and 交易年月=" & YearMonth)
+            End If
+            UpCardDataTable.Update(TableName.TradManageTable)
+            UpCardDataTable.Update(TableName.TradRecordTable)
+        Finally
+            db.Close()
+            db.Dispose()
+        End Try
     End Sub
 End Class

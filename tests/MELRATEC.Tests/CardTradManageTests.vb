@@ -27,7 +27,7 @@ Public Class CardTradManageTests
     <Fact>
     Public Sub OpeningShowsTheMonthOfTheCardAndOpensItsLedger()
         Assert.Equal("5000 元", Trades.whje.Text)
-        Assert.Equal(Format(New Date(Today.Year, Today.Month, 6), "yyyy-MM-dd"), Trades.zdrq.Text)
+        Assert.Equal(Format(New Date(Today.Year, Today.Month, 5), "yyyy-MM-dd"), Trades.zdrq.Text)
         Assert.Equal("编号：A1", Trades.LabelX17.Text)
         Assert.Equal(5000.0, Ledger("还款额度"))
     End Sub

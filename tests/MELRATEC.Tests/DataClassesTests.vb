@@ -22,7 +22,7 @@ Public Class DataClassesTests
         TestData.Scalar("INSERT INTO 交易帐表(编号,卡号,已还金额,还款额度,交易年月) VALUES ('A2',@p0,1200,3000,201603)", TestData.Card2)
         Dim Card As CardProperties = New CardInfo().Gets(TestData.Card2, 201603)
         Assert.Equal(1800.0, Card.ApMoney)
-        Assert.Equal(#3/21/2016#, Card.zdDate)
+        Assert.Equal(#3/20/2016#, Card.zdDate)
         ' The due day 8 comes before the statement day 20, so it falls in the next month.
         Assert.Equal(#4/8/2016#, Card.hkDate)
         Assert.True(Card.isOverdue)
@@ -35,6 +35,7 @@ Public Class DataClassesTests
         Dim Card As CardProperties = New CardInfo().Gets(TestData.Card1, 201602)
         Assert.Equal(29, Card.zdDay)
         Assert.Equal(29, Card.hkDay)
+        Assert.Equal(#2/29/2016#, Card.zdDate)
         Assert.Equal(#2/29/2016#, Card.hkDate)
     End Sub
 
@@ -45,7 +46,7 @@ Public Class DataClassesTests
         Assert.Equal("王五", Trad.MasterName)
         Assert.Equal("张三", Trad.AgentName)
         Assert.Equal(200.0, Trad.AgentRate)
-        Assert.Equal(#3/6/2016#, Trad.zdDay)
+        Assert.Equal(#3/5/2016#, Trad.zdDay)
         Assert.Equal(#3/25/2016#, Trad.hkDay)
         Assert.Equal(20201101, Trad.EffectiveDate)
         Trad = New TradInfo().Gets(TestData.Card1, 201603, #3/1/2016#)
@@ -99,7 +100,7 @@ Public Class DataClassesTests
     <Fact>
     Public Sub ZdhkCalcPutsAnEarlierDueDayInTheNextMonth()
         Dim Data As ZdhkProperties = New ZdhkCalc().Calc(#3/1/2016#, 20, 8)
-        Assert.Equal(#3/21/2016#, Data.zdDay)
+        Assert.Equal(#3/20/2016#, Data.zdDay)
         Assert.Equal(#4/8/2016#, Data.hkDay)
         Assert.True(Data.syDay > 0)
         Dim NextMonth As Date = New Date(Today.Year, Today.Month, 1).AddMonths(1)

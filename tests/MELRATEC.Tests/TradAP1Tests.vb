@@ -85,6 +85,17 @@ Public Class TradAP1Tests
         Assert.InRange(CDec(Rows(1)("APMoney")), 491D, 499D)
         Assert.True(Rows.All(Function(r) CDate(r("APDay")) >= CDate(Rows(0)("APDay"))))
         Assert.Equal(13000D, Sum(Rows, "还款"))
+        ' A single repayment day keeps the advance repayment, and any usable day may be the one.
+        Box("hkbs").Text = "1"
+        Dim Days As New List(Of Date)
+        For i As Integer = 1 To 5
+            Member(Of Button)(Plan, "ButtonX2").PerformClick()
+            Rows = Lines()
+            Assert.Equal(500D, Rows(0)("APMoney"))
+            Assert.Equal(13000D, Sum(Rows, "还款"))
+            Days.Add(CDate(Rows(0)("APDay")))
+        Next
+        Assert.Contains(Days, Function(d) d <> Member(Of Date)(Plan, "hkDate"))
     End Sub
 
     <Fact>
