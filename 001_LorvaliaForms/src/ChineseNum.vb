@@ -80,6 +80,7 @@ Public Class ChineseNum
         While ZeronString.EndsWith("零")
             ZeronString = ZeronString.Substring(0, ZeronString.Length - 1)
         End While
+        If ZeronString = "" Then ZeronString = "零元" '金额为零
 
         '最后一个字符如果为元则加个整字，反之什么都不加
         While ZeronString.EndsWith("元")

@@ -43,6 +43,7 @@ Public Class CutPictures
             Dim srcRect As Rectangle = New Rectangle((Num * PhotoWidth) - PhotoWidth, 0, PhotoWidth, PhotoBitHeight)
             Dim descRect As Rectangle = New Rectangle(0, 0, PhotoWidth, PhotoBitHeight)
             g.DrawImage(PhotoBig, descRect, srcRect, GraphicsUnit.Pixel)
+            g.Dispose()
             If Tbg = 0 Then
                 Return bm
 
@@ -82,6 +83,8 @@ Public Class CutPictures
             Dim srcRect As Rectangle = New Rectangle(BeginWidth, 0, PhotoWidth, PhotoBitHeight)
             Dim descRect As Rectangle = New Rectangle(0, 0, PhotoWidth, PhotoBitHeight)
             g.DrawImage(PhotoBig, descRect, srcRect, GraphicsUnit.Pixel)
+            g.Dispose()
+            PhotoBig.Dispose()
             Return bm
         Catch ex As Exception
             Return 0
@@ -103,6 +106,7 @@ Public Class CutPictures
             Dim map As Bitmap = New Bitmap(Rects.Width, Rects.Height, PixelFormat.Format32bppRgb)
             Dim g As Graphics = Graphics.FromImage(map)
             g.DrawImage(Images, rec, Rects, GraphicsUnit.Pixel)
+            g.Dispose()
             Return map
         Catch ex As Exception
             Return 0
@@ -128,6 +132,9 @@ Public Class CutPictures
         Dim rf As Rectangle = New Rectangle((frm.Width - 4), 0, 4, 40)
         Dim image2 As Image = CutImage(Image, rc)
         g.DrawImage(image2, rf)
+        g.Dispose()
+        image1.Dispose()
+        image2.Dispose()
     End Sub
 
     ''' <summary>
@@ -164,7 +171,7 @@ Public Class CutPictures
         g.DrawImage(img5, srect4)
         Dim srect5 As Rectangle = New Rectangle(0, (FormHeight - img6.Height), img6.Width, img6.Height)
         g.DrawImage(img6, srect5)
-        Dim srect6 As Rectangle = New Rectangle(10, (FormHeight - img7.Height), (FormWidth - (img5.Width + img8.Width)), img7.Height)
+        Dim srect6 As Rectangle = New Rectangle(img6.Width, (FormHeight - img7.Height), (FormWidth - (img6.Width + img8.Width)), img7.Height)
         g.DrawImage(img7, srect6)
         ' The corner is drawn after the bottom edge, so it covers any overlap with it.
         Dim srect7 As Rectangle = New Rectangle((FormWidth - img8.Width), (FormHeight - img8.Height), img8.Width, img8.Height)

@@ -35,6 +35,7 @@ Public Class Sockets
         Dim Tcount As Integer = -1
 
         Dim recvStream As New System.IO.MemoryStream
+        Dim headStream As New System.IO.MemoryStream '200 字节的头部可能分几次到达
         '//接收缓冲区
         Dim Pos As Integer
         Dim timeNow As DateTime
@@ -65,7 +66,10 @@ Public Class Sockets
                     Dim reads(btLen - 1) As Byte
                     Tsocket.GetStream.Read(reads, 0, reads.Length)
 
-                    If Tcount = -1 Then
+                    If Tcount = -1 AndAlso headStream.Length + btLen < 200 Then
+                        headStream.Write(reads, 0, btLen) '头部未收全，先存起来
+                    ElseIf Tcount = -1 Then
+                        headStream.Write(reads, 0, btLen) : reads = headStream.ToArray() : btLen = reads.Length
                         Array.Copy(reads, sendMsgValue, 200)
                         Tcount = Request.Key(System.Text.Encoding.Default.GetString(sendMsgValue), "Len")
                         Result = Request.Key(System.Text.Encoding.Default.GetString(sendMsgValue), "ResultValue")

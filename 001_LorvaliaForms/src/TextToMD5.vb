@@ -6,7 +6,7 @@ Public Class TextToMD5
 
     Public Shared Function MD5(ByVal strSource As String, Optional ByVal Code As Integer = 32) As String
 
-        Dim StrTrans As New System.Text.ASCIIEncoding()
+        Dim StrTrans As New System.Text.UTF8Encoding()
         Dim ReadbyteArray As Byte() = StrTrans.GetBytes(strSource)
 
         Dim outputBytes As Byte() = CType(CryptoConfig.CreateFromName("MD5"), HashAlgorithm).ComputeHash(ReadbyteArray)

@@ -12,6 +12,7 @@ Public Class LibraryTests
         Assert.Equal("一万零五十元整", ChineseNum.ConvertToChineseNum(10050))
         Assert.Equal("(负)五元整", ChineseNum.ConvertToChineseNum(-5))
         Assert.Equal("一亿元整", ChineseNum.ConvertToChineseNum(100000000))
+        Assert.Equal("零元整", ChineseNum.ConvertToChineseNum(0))
     End Sub
 
     <Fact>
@@ -26,6 +27,7 @@ Public Class LibraryTests
     Public Sub MD5GivesThe32OrThe16CharacterDigest()
         Assert.Equal("900150983cd24fb0d6963f7d28e17f72", TextToMD5.MD5("abc"))
         Assert.Equal("3cd24fb0d6963f7d", TextToMD5.MD5("abc", 16))
+        Assert.Equal("a7bac2239fcdcb3a067903d8077c4a07", TextToMD5.MD5("中文"))
     End Sub
 
     <Fact>
@@ -43,6 +45,8 @@ Public Class LibraryTests
         Assert.Equal("li", Request.Key("id=7&name=li", "name"))
         Assert.Equal("7", Request.Key("id=7&name=li", "ID"))
         Assert.Equal("", Request.Key("id=7", "name"))
+        Assert.Equal("", Request.Key("name", "name"))
+        Assert.Equal("li", Request.Key("myname=wu&name=li", "name"))
         Assert.Equal("2", Request.Key("a=1" & vbCrLf & "b=2", "b", "vbcrlf"))
     End Sub
 
@@ -55,6 +59,18 @@ Public Class LibraryTests
             Assert.Equal(Color.Red.ToArgb(), Column.GetPixel(0, 0).ToArgb())
             Assert.Equal(0, New CutPictures().Cut_Photo(Picture, 1, 0, 0))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangeSizeDrawsTheBottomEdgeBetweenItsCorners()
+        Dim Corner As New Bitmap(4, 4), Edge As New Bitmap(32, 4), Other As New Bitmap(2, 4)
+        Using g As Graphics = Graphics.FromImage(Edge)
+            g.Clear(Color.Red)
+        End Using
+        Dim Frame As Bitmap = New CutPictures().ChangeSize(40, 20, Corner, Edge, Corner, Other, Other, Corner, Edge, Corner)
+        Assert.Equal(Color.Red.ToArgb(), Frame.GetPixel(4, 19).ToArgb())
+        Assert.Equal(Color.Red.ToArgb(), Frame.GetPixel(35, 19).ToArgb())
+        Assert.Equal(0, Frame.GetPixel(3, 19).A)
     End Sub
 
 End Class
