@@ -1,5 +1,4 @@
 Imports System.Windows.Forms
-Imports MELRATEC.OfficeExcel
 Imports DevComponents.AdvTree
 Imports DevComponents.DotNetBar
 Imports System.Linq

@@ -10,17 +10,12 @@ Imports System.IO.Ports
 Imports DevComponents.AdvTree
 Imports DevComponents.DotNetBar
 Imports DevComponents.Editors
-Imports DevComponents.Tree
 Imports MELRATEC.MySharedFunctions
-Imports MELRATEC.Outer
-Imports MELRATEC.ServerModule
 Imports System.Data.OleDb
 Imports System.Management
 Imports System.Runtime.Serialization.Formatters
 Imports System.Runtime.Serialization.Formatters.Binary
-Imports MELRATEC.SerialList
 Imports DevComponents.DotNetBar.SuperGrid
-Imports DevComponents.DotNetBar.SuperGrid.Style
 
 Partial Public Class TradingAP
     Inherits DevComponents.DotNetBar.OfficeForm
