@@ -82,7 +82,7 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits ProgressBar
         Public Property BackgroundStyle As New ElementStyle
         Public Property ProgressType As eProgressItemType
-        Public Property Style As eDotNetBarStyle
+        Public Shadows Property Style As eDotNetBarStyle
         Public Property TextVisible As Boolean
     End Class
 
