@@ -118,7 +118,7 @@ Partial Public Class TradingAP
     ''' <summary>用 TradAP1 的安排为卡片安排当月</summary>
     Private Function PlanCard(ByVal Trad As TradProperties) As DevComponents.AdvTree.Node
         Using Planner As New TradAP1
-            Return Planner.MakePlan(Trad.CardID, YearDay, PlanOptions(True))
+            Return Planner.MakePlan(Trad.CardID, YearMonth, PlanOptions(True))
         End Using
     End Function
 
@@ -158,7 +158,7 @@ Partial Public Class TradingAP
             Dim Trad As TradProperties = n.Tag
             LabelX28.Text = "正在安排 " & NumberFilt.NumFilt(Trad.CardID, " ")
             Application.DoEvents()
-            If New CardInfo().Gets(Trad.CardID, YearDay).ApMoney >= Val(xybx.Text) Then
+            If New CardInfo().Gets(Trad.CardID, YearMonth).ApMoney >= Val(xybx.Text) Then
                 Dim Plan As DevComponents.AdvTree.Node = PlanCard(Trad)
                 If Plan IsNot Nothing Then AdvTree2.Nodes.Add(Plan) : Count += 1
             End If
@@ -199,7 +199,7 @@ Partial Public Class TradingAP
             MsgBox("刷卡金额必须大于0")
             Exit Sub
         End If
-        CardTradManage.RecordTrad(New CardInfo().Gets(Trad.CardID), YearDay, "刷卡", IntegerInput1.Value, PosComboxList.SelectedValue, Today, "")
+        CardTradManage.RecordTrad(New CardInfo().Gets(Trad.CardID), YearMonth, "刷卡", IntegerInput1.Value, PosComboxList.SelectedValue, Today, "")
         LabelX25.Text = NumberFilt.NumFilt(Trad.CardID, " ") & " 已刷卡 " & IntegerInput1.Value & " 元"
         IntegerInput1.Value = 0
     End Sub

@@ -79,8 +79,7 @@ Partial Public Class TradingAP
     Dim PosTypeList As PosTypeList
 
     Dim comDate As Date
-    Dim YearDay As Integer
-    Dim _ComboxChange
+    Dim YearMonth As Integer
     Dim AgentID As Integer
 
     ''' <summary>
@@ -106,9 +105,6 @@ Partial Public Class TradingAP
         LoadMonthList()
         LoadSalesList()
         LoadPos()
-        ' Set last, after the defaults are chosen and all three lists are bound with their first
-        ' selections made.
-        _ComboxChange = True
     End Sub
 
     ''' <summary>
@@ -194,7 +190,7 @@ Partial Public Class TradingAP
         ' accepting that order.
         comDate = CDate(MonthCombox.GetItemText(MonthCombox.SelectedItem).Replace("年", "-").Replace("月", "-") + "01")
         ' The month key is converted to Integer implicitly, so it must be numeric text.
-        YearDay = MonthCombox.GetItemText(MonthCombox.SelectedValue)
+        YearMonth = MonthCombox.GetItemText(MonthCombox.SelectedValue)
         ' Only the part before the first "|" is used, converted to Integer; a key without "|"
         ' passes through whole.
         AgentID = Split(SalesBox.GetItemText(SalesBox.SelectedValue), "|")(0)
@@ -207,14 +203,14 @@ Partial Public Class TradingAP
 
     Private Sub LoadCardMaster()
         '列表交给界面线程填写
-        If Not IsDisposed Then Me.Invoke(New MethodInvoker(Sub() ListCards(AdvTree1, AgentID, YearDay, comDate)))
+        If Not IsDisposed Then Me.Invoke(New MethodInvoker(Sub() ListCards(AdvTree1, AgentID, YearMonth, comDate)))
     End Sub
 
     ''' <summary>
     ''' 在 Tree 中列出销售员客户的卡片及其当月数据（TradAP1 也用），每个节点的 Tag 为卡片的 TradProperties；
     ''' TradInfo.Gets 为没有当月帐的卡建立帐。
     ''' </summary>
-    Friend Shared Sub ListCards(ByVal Tree As DevComponents.AdvTree.AdvTree, ByVal AgentID As Integer, ByVal YearDay As Integer, ByVal comDate As Date)
+    Friend Shared Sub ListCards(ByVal Tree As DevComponents.AdvTree.AdvTree, ByVal AgentID As Integer, ByVal YearMonth As Integer, ByVal comDate As Date)
         Dim db As New SqlitDataBase
         Dim dv As DataView = db.SelectSql("SELECT A.卡号 FROM 卡片列表 A JOIN 卡主列表 B ON A.客户ID=B.ID WHERE B.代理ID=@p0 ORDER BY A.客户ID,A.CID", AgentID)
         db.Close()
@@ -222,7 +218,7 @@ Partial Public Class TradingAP
         Dim TradInfo As New TradInfo
         Tree.Nodes.Clear()
         For Each r As DataRowView In dv
-            Dim Trad As TradProperties = TradInfo.Gets(r("卡号"), YearDay, comDate)
+            Dim Trad As TradProperties = TradInfo.Gets(r("卡号"), YearMonth, comDate)
             Dim n As New DevComponents.AdvTree.Node
             n.Name = Trad.CardID
             n.Tag = Trad
