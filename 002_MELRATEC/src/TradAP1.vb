@@ -14,7 +14,7 @@ Partial Public Class TradAP1
     Private Sub LoadApDate(ByVal CardID As String, ByVal YearMonth As Integer)
         Dim APDateTable As APDateTable
         Dim ApCountDT As Integer
-        Dim ApCardProperties As New CardProperties
+        Dim ApCardProperties As CardProperties
         Dim CardInfo As New CardInfo
         Dim APCountTime As Integer
         ApCardProperties = CardInfo.Gets(CardID, YearMonth)
@@ -35,20 +35,20 @@ Partial Public Class TradAP1
         Dim NoHK As String = String.Empty
         APDateTable = New APDateTable("APDateTable")
         Dim DataDateTime As Date = ApCardProperties.zdDate
-        Dim ProsState As String = String.Empty
+        Dim DayText As String = String.Empty
         Dim DCount As Integer = 0
         Dim LineCount As Integer = 0
         ' The range includes the due date. Each row is "date‖weekday‖amount‖isAP", and isAP is 1
         ' for a usable day.
         While Not DataDateTime > ApCardProperties.hkDate '生成日期表
-            ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖1" : LineCount = 1
-            If Me.CheckBoxX1.Checked Then If GetWeek(DataDateTime) = "周五" Or GetWeek(DataDateTime) = "周六" Then ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
-            If Me.CheckBoxX2.Checked Then If DateDiff(DateInterval.Day, DataDateTime, Today) = 0 Then ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
+            DayText = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖1" : LineCount = 1
+            If Me.CheckBoxX1.Checked Then If GetWeek(DataDateTime) = "周五" Or GetWeek(DataDateTime) = "周六" Then DayText = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
+            If Me.CheckBoxX2.Checked Then If DateDiff(DateInterval.Day, DataDateTime, Today) = 0 Then DayText = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
             ' Past days are always excluded, whatever the check boxes say. A later rule overrides
             ' an earlier one, so any exclusion sets the flag to 0.
-            If DateDiff(DateInterval.Day, DataDateTime, Today) > 0 Then ProsState = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
+            If DateDiff(DateInterval.Day, DataDateTime, Today) > 0 Then DayText = DataDateTime & "‖" & GetWeek(DataDateTime) & "‖0‖0" : LineCount = 0
             DCount += LineCount
-            APDateTable.Add(ProsState)
+            APDateTable.Add(DayText)
             DataDateTime = DateAdd(DateInterval.Day, 1, DataDateTime)
         End While
         If DCount <= 0 Then MsgBox("没有有效的还款天数！", MsgBoxStyle.OkOnly, Nothing) : Exit Sub
@@ -56,49 +56,49 @@ Partial Public Class TradAP1
         ' This many usable days must be switched off so that only hkbs days remain.
         ApCountDT = DCount - Me.hkbs.Text '不还款的天数笔数。
         If ApCountDT > 0 Then
-            Dim rows_isAP() As DataRow = APDateTable.DataTable.Select("isAP=1") : Dim fmark As Double = 1
-            While fmark <= (DCount - Me.hkbs.Text)
-ln1:
+            Dim rows_isAP() As DataRow = APDateTable.DataTable.Select("isAP=1") : Dim OffCount As Double = 1
+            While OffCount <= (DCount - Me.hkbs.Text)
+DrawAgain:
                 Dim r1 As New Random : Dim Rn As Integer
                 Rn = r1.Next(0, rows_isAP.Count)
                 ' Indexes already chosen are kept in NoHK as "[n]", and a repeat draws again.
-                If InStr(NoHK, "[" & Rn & "]") = 0 Then rows_isAP(Rn)("isAP") = "0" : NoHK &= "[" & Rn & "]" Else GoTo ln1
-                fmark += 1
+                If InStr(NoHK, "[" & Rn & "]") = 0 Then rows_isAP(Rn)("isAP") = "0" : NoHK &= "[" & Rn & "]" Else GoTo DrawAgain
+                OffCount += 1
             End While
         End If
         ' The advance repayment is removed first so it is not split again.
         ApCardProperties.ApMoney -= ChkPrice.Text '总刷卡金额要减少当前先行还款。
         Dim rows() As DataRow = APDateTable.DataTable.Select("isAP=1") '查询可还款的行。
-        Dim Rh As Integer = 0
+        Dim RowIndex As Integer = 0
         APCountTime = Me.hkbs.Text
         Dim Apmoney As Double = 0
         Dim BeforeMoney As Double = ApCardProperties.ApMoney
-        Dim CardType As Double = 0
+        Dim DayMoney As Double = 0
         Dim PartMoney As Double = 0
         For Each r In rows
             ' A single repayment day also takes the advance repayment, marked as on the first day below.
             If rows.Count = 1 Then r("APMoney") = BeforeMoney + ChkPrice.Text : r("isAP") = "2" : Exit For
             ' The last usable row takes whatever remains, so the day amounts always add up to
             ' ApMoney.
-            If Rh = rows.Count - 1 Then r("APMoney") = BeforeMoney : Exit For '到了最后一行循环全部刷掉
+            If RowIndex = rows.Count - 1 Then r("APMoney") = BeforeMoney : Exit For '到了最后一行循环全部刷掉
             ' Integer average of what is left over the days still to fill. For example, 10000 over
             ' 4 days gives 2500. Rn is 0.6 to 0.9, so the drawn amount falls between 1500 and
             ' 2499.
-            CardType = BeforeMoney \ APCountTime '每张卡平均金额
+            DayMoney = BeforeMoney \ APCountTime '每天平均金额
             Dim r1, r2 As New Random, Rn As Double
-            Rn = r2.Next(6, 10) / 10 : CardType = r1.Next(CardType * Rn, CardType) '根据系统自动填写的平均金额随机一个金额；
-            If CardType > 100 Then
-                CardType = ConversionInt(CardType, 2)
-            ElseIf CardType > 10 Then
-                CardType = ConversionInt(CardType, 1)
+            Rn = r2.Next(6, 10) / 10 : DayMoney = r1.Next(DayMoney * Rn, DayMoney) '根据系统自动填写的平均金额随机一个金额；
+            If DayMoney > 100 Then
+                DayMoney = ConversionInt(DayMoney, 2)
+            ElseIf DayMoney > 10 Then
+                DayMoney = ConversionInt(DayMoney, 1)
             Else
-                CardType = ConversionInt(CardType, 0)
+                DayMoney = ConversionInt(DayMoney, 0)
             End If
-            If Rh = 0 Then
+            If RowIndex = 0 Then
                 ' ChkPrice was taken out of ApMoney before the split and is added back here. isAP
                 ' = "2" marks this day so the swipe plan records the advance repayment separately.
-                r("APMoney") = CardType + ChkPrice.Text : BeforeMoney -= CardType : r("isAP") = "2" '生成第一笔还款 '标记 isAP=2 为已创建还款日
-                APCountTime -= 1 : Rh += 1 : GoTo SuikaUnknow
+                r("APMoney") = DayMoney + ChkPrice.Text : BeforeMoney -= DayMoney : r("isAP") = "2" '生成第一笔还款 '标记 isAP=2 为已创建还款日
+                APCountTime -= 1 : RowIndex += 1 : GoTo NextRepayDay
             Else
                 Dim rr As New Random
                 Dim Rn2 As Integer
@@ -107,7 +107,7 @@ ln1:
                 NoHK &= "[" & Rn2 & "]"
                 ' PartMoney is 5% of the drawn amount, and Rn2 is 2 to 5 of those parts. For
                 ' example, 2000 with Rn2 = 3 gives 2000 - 100 * 3 = 1700.
-                PartMoney = CardType \ 20
+                PartMoney = DayMoney \ 20
                 If PartMoney > 1000 Then
                     PartMoney = ConversionInt(PartMoney, 3)
                 ElseIf PartMoney > 100 Then
@@ -117,58 +117,57 @@ ln1:
                 Else
                     PartMoney = ConversionInt(PartMoney, 0)
                 End If
-                Apmoney = CardType - PartMoney * Rn2
+                Apmoney = DayMoney - PartMoney * Rn2
                 BeforeMoney -= Apmoney
-                r("APMoney") = Apmoney : APCountTime -= 1 : Rh += 1
+                r("APMoney") = Apmoney : APCountTime -= 1 : RowIndex += 1
             End If
-SuikaUnknow:
+NextRepayDay:
         Next
-        Dim Rate As Double = 0, HKSpace As Double = 0
+        Dim SwipeLeft As Double = 0
         Dim ran As New Random
         SHDateTable = New SHDateTable("SHDateTable")
-        Dim LastSH As Integer = 0 : Dim datagf As Object
-        For Each datagf In APDateTable.DataTable.Rows
+        Dim DayRow As Object
+        For Each DayRow In APDateTable.DataTable.Rows
             ' Days with no amount (unused days) get no repayment or swipe rows.
-            HKSpace = datagf("APMoney") : If HKSpace = 0 Then GoTo DoneSHTI
-            If datagf("isAP") = "2" AndAlso ChkPrice.Text > 0 Then
-                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖还款‖" & ChkPrice.Text & "‖0‖" & "‖0") '第一次还款完成刷卡还款。
-                Dim Str1 As String = GetPos(ChkPrice.Text, datagf("APDay"))
-                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖刷卡‖" & ChkPrice.Text - ran.Next(1, 10) & "‖" & Str1.Split(",")(1) & "‖" & Str1.Split(",")(2) & "‖1")
-                HKSpace -= ChkPrice.Text
+            SwipeLeft = DayRow("APMoney") : If SwipeLeft = 0 Then GoTo NextPlanDay
+            If DayRow("isAP") = "2" AndAlso ChkPrice.Text > 0 Then
+                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & DayRow("APDay") & "‖还款‖" & ChkPrice.Text & "‖0‖" & "‖0") '第一次还款完成刷卡还款。
+                Dim Str1 As String = GetPos(ChkPrice.Text, DayRow("APDay"))
+                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & DayRow("APDay") & "‖刷卡‖" & ChkPrice.Text - ran.Next(1, 10) & "‖" & Str1.Split(",")(1) & "‖" & Str1.Split(",")(2) & "‖1")
+                SwipeLeft -= ChkPrice.Text
             End If
-            SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖还款‖" & HKSpace & "‖0‖" & "‖0")
+            SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & DayRow("APDay") & "‖还款‖" & SwipeLeft & "‖0‖" & "‖0")
             ' Swipes are taken from the day's amount until 10 or less is left. GetPos returns the
             ' amount, machine ID and merchant name, comma-separated.
             Do
-                Dim Str1 As String = GetPos(HKSpace, datagf("APDay"))
-                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & datagf("APDay") & "‖刷卡‖" & Str1.Split(",")(0) & "‖" & Str1.Split(",")(1) & "‖" & Str1.Split(",")(2) & "‖1")
-                HKSpace -= Double.Parse(Str1.Split(",")(0))
-            Loop While HKSpace > 10
-            LastSH += 1
-DoneSHTI:
+                Dim Str1 As String = GetPos(SwipeLeft, DayRow("APDay"))
+                SHDateTable.Add((SHDateTable.DataTable.Rows.Count + 1) & "‖" & DayRow("APDay") & "‖刷卡‖" & Str1.Split(",")(0) & "‖" & Str1.Split(",")(1) & "‖" & Str1.Split(",")(2) & "‖1")
+                SwipeLeft -= Double.Parse(Str1.Split(",")(0))
+            Loop While SwipeLeft > 10
+NextPlanDay:
         Next
         AdvTree2.Nodes.Clear()
-        Dim us As New DevComponents.AdvTree.Node
-        us.Text = NumberFilt.NumFilt(CardID, " ")
-        us.Name = CardID
-        us.Tag = Me.CardTag
-        us.ImageIndex = 0
-        us.Style = Me.red
-        For Each dataCG In APDateTable.DataTable.Rows
-            Dim datew As New DevComponents.AdvTree.Node
-            datew.Name = dataCG("APDay")
+        Dim CardNode As New DevComponents.AdvTree.Node
+        CardNode.Text = NumberFilt.NumFilt(CardID, " ")
+        CardNode.Name = CardID
+        CardNode.Tag = Me.CardTag
+        CardNode.ImageIndex = 0
+        CardNode.Style = Me.red
+        For Each DayRow In APDateTable.DataTable.Rows
+            Dim DayNode As New DevComponents.AdvTree.Node
+            DayNode.Name = DayRow("APDay")
             ' Past or unused days are shown greyed, with Tooltip -1. Usable days are expanded,
             ' with Tooltip 1.
-            If Date.Parse(dataCG("APDay")) < Today Or dataCG("isAP") = "0" Then datew.Style = Me.gq : datew.Tooltip = -1 Else datew.Style = Me.AllowAp : datew.Expanded = True : datew.Tooltip = 1
-            datew.ImageIndex = 20 : datew.Tag = "0|0"
-            datew.Text = dataCG("APDay") & "（" & GetWeek(dataCG("APDay")) & ")，还款金额：" & dataCG("APMoney") & "，刷卡金额：" & Me.SHDateTable.DataTable.Compute("sum(apmoney)", "APDay='" & dataCG("APDay") & "' and aptype='刷卡'")
-            For Each shdate As DataRow In SHDateTable.DataTable.Select("APDay='" & dataCG("APDay") & "'", "ID asc")
-                datew.Nodes.Add(AddNode(shdate("APType"), shdate("APmoney") & "【机器：" & shdate("PID") & ")" & shdate("merName") & "】", shdate("APMoney"), shdate("APType")))
+            If Date.Parse(DayRow("APDay")) < Today Or DayRow("isAP") = "0" Then DayNode.Style = Me.gq : DayNode.Tooltip = -1 Else DayNode.Style = Me.AllowAp : DayNode.Expanded = True : DayNode.Tooltip = 1
+            DayNode.ImageIndex = 20 : DayNode.Tag = "0|0"
+            DayNode.Text = DayRow("APDay") & "（" & GetWeek(DayRow("APDay")) & ")，还款金额：" & DayRow("APMoney") & "，刷卡金额：" & Me.SHDateTable.DataTable.Compute("sum(apmoney)", "APDay='" & DayRow("APDay") & "' and aptype='刷卡'")
+            For Each PlanRow As DataRow In SHDateTable.DataTable.Select("APDay='" & DayRow("APDay") & "'", "ID asc")
+                DayNode.Nodes.Add(AddNode(PlanRow("APType"), PlanRow("APmoney") & "【机器：" & PlanRow("PID") & ")" & PlanRow("merName") & "】", PlanRow("APMoney"), PlanRow("APType")))
             Next
-            us.Nodes.Add(datew)
+            CardNode.Nodes.Add(DayNode)
         Next
-        AdvTree2.Nodes.Add(us)
-        us.Expanded = True
+        AdvTree2.Nodes.Add(CardNode)
+        CardNode.Expanded = True
         Me.ExpandablePanel1.Expanded = False
         CountApPrice()
     End Sub
