@@ -2,12 +2,9 @@ Imports System.ComponentModel
 Imports System.Globalization
 Public Class CardManage
 
-    Dim TableName As String = "卡片列表"
     Dim CMID As Integer = 0  '客户ID
-    Dim RowsID As Integer = 0 '行标识ID
     Dim LoadComplete As Boolean = False  '设置是否加载完毕
     Dim SalesName As String = String.Empty  '业务员名称
-    Dim NewRowsIndex As Integer = -1 '行序号
     '银行列表，CardMaster 增加卡片时也用
     Friend Const BankNames As String = "招商银行、建设银行、中国银行、农业银行、工商银行、民生银行、平安银行、兴业银行、交通银行、光大银行、中信银行、华夏银行、邮政储蓄银行、浦东发展银行、深圳发展银行、广发银行、北京银行、南京银行、重庆银行、大连银行、广州银行、宁波银行、杭州银行、上海银行、温州银行"
  
@@ -30,10 +27,9 @@ Public Class CardManage
         ' Item 0 is a prompt, and ButtonX1 rejects it by its text, so both strings must stay
         ' identical.
         BankComList.Items.Add("填写或选择")
-        Dim L As String = BankNames
-        Dim tmpStr As String
-        For Each tmpStr In Split(L, "、")
-            BankComList.Items.Add(tmpStr)
+        Dim Bank As String
+        For Each Bank In Split(BankNames, "、")
+            BankComList.Items.Add(Bank)
         Next
         BankComList.SelectedIndex = 0
     End Sub
@@ -44,10 +40,10 @@ Public Class CardManage
         Dim DV As DataView
         Dim x As Integer = 0
         Dim CardAmount As Double = 0
-        Dim [MyBase] As New SqlitDataBase   '访问数据库
+        Dim db As New SqlitDataBase   '访问数据库
  
         x = 0
-        DV = [MyBase].SelectSql("Select * from 卡片列表 where 客户ID=" & CMID)
+        DV = db.SelectSql("Select * from 卡片列表 where 客户ID=" & CMID)
         For Each DR In DV
             ' Values are positional and must follow the grid's column order from 序号 to 所属银行; 序号
             ' starts at 1, and the Tag below holds CID, which editing and deleting use to find the
@@ -57,8 +53,8 @@ Public Class CardManage
             CardAmount = CardAmount + DR("卡片额度")
             x = x + 1
         Next
-        [MyBase].Close()
-        [MyBase].Dispose()
+        db.Close()
+        db.Dispose()
         '先将第一列排序
         DataGridViewX1.Sort(序号, ListSortDirection.Ascending)
         '将加载标识设置为True完成，在此之前为False，DataViewX有多个需要处理事件CellValueChanged的，在更新DataViewX前将其设置为False，
@@ -102,12 +98,12 @@ Public Class CardManage
                 '启用只读后，ReadOnly是True,不更新到数据库
                 Exit Sub
             End If
-            Dim l_class As New DAL
+            Dim DataAccess As New DAL
             ' The column's Name is used as the field name and its ToolTipText ("int", "char",
             ' "date") as the value type, so renaming a column or changing its tooltip changes what
             ' UpDataDB writes.
-            Dim TipsStr As String = l_class.UpDataDB("卡片列表", DataGridViewX1.Columns(e.ColumnIndex).Name, DataGridViewX1(e.ColumnIndex, e.RowIndex).Value, DataGridViewX1.Columns(e.ColumnIndex).ToolTipText, "CID=" & DataGridViewX1.CurrentRow.Tag)
-            l_class = Nothing
+            Dim TipsStr As String = DataAccess.UpDataDB("卡片列表", DataGridViewX1.Columns(e.ColumnIndex).Name, DataGridViewX1(e.ColumnIndex, e.RowIndex).Value, DataGridViewX1.Columns(e.ColumnIndex).ToolTipText, "CID=" & DataGridViewX1.CurrentRow.Tag)
+            DataAccess = Nothing
             If TipsStr <> "" Then
                 MsgBox(TipsStr)
             End If
@@ -190,9 +186,9 @@ Public Class CardManage
             End If
 
             '添加数据，如果存在，则更新
-            Dim KSA As New SearchClass
-            Dim Aid As Integer = KSA.SearchAgentID(SalesName)
-            KSA = Nothing
+            Dim Search As New SearchClass
+            Dim Aid As Integer = Search.SearchAgentID(SalesName)
+            Search = Nothing
 
             ' Decimal keeps every digit of a long card number, and the invariant culture keeps
             ' separators out of the SQL text.
@@ -204,11 +200,11 @@ Public Class CardManage
             Dim TempLimit As Integer = CInt(leBox.Text)
             Dim RepayAmount As Integer = CInt(hkedBox.Text)
 
-            Dim [MyBase] As New SqlitDataBase
+            Dim db As New SqlitDataBase
             Dim DV As DataView
             ' Duplicates are checked per customer, so the same card number under another customer
             ' ID is still inserted.
-            DV = [MyBase].SelectSql("SELECT cid FROM 卡片列表 where 卡号=" & CardNo.ToString(CultureInfo.InvariantCulture) & " and 客户ID=" & CMID)
+            DV = db.SelectSql("SELECT cid FROM 卡片列表 where 卡号=" & CardNo.ToString(CultureInfo.InvariantCulture) & " and 客户ID=" & CMID)
             '如果数据已存在，则提示不更新
             If DV.Count > 0 Then
                 MsgBox("此卡号已存在！")
@@ -216,10 +212,10 @@ Public Class CardManage
                 ' The day is fixed at 01, matching the grid's yyyy-MM-01 format; for example, 2016
                 ' and 3 give 2016-3-01.
                 Dim EDate As Date = yxqYear.Text & "-" & yxqMonth.Text & "-01"  '拼接成卡有效期的日期
-                [MyBase].UpdateSql("INSERT INTO 卡片列表(卡号,密码,帐单日,还款日,CVV码,EffectiveDate,卡片额度,临时额度,还款额度,所属银行,客户ID,代理ID,客户名字,代理名字,PostDate,备注,增加日期) values ('" & CardBox.Text.Replace("'", "''") & "','" & PwdBox.Text.Replace("'", "''") & "'," & BillDay & "," & RepayDay & "," & CvvNo & "," & FormatDate.DateNum(EDate) & "," & CreditLimit & "," & TempLimit & "," & RepayAmount & ",'" & BankComList.Text.Replace("'", "''") & "'," & CMID & "," & Aid & ",@p0,@p1," & FormatDate.DateNum(Now) & ",'" & MarkBox.Text.Replace("'", "''") & "','" & Now & "')", Parm.CMCname, SalesName)
+                db.UpdateSql("INSERT INTO 卡片列表(卡号,密码,帐单日,还款日,CVV码,EffectiveDate,卡片额度,临时额度,还款额度,所属银行,客户ID,代理ID,客户名字,代理名字,PostDate,备注,增加日期) values ('" & CardBox.Text.Replace("'", "''") & "','" & PwdBox.Text.Replace("'", "''") & "'," & BillDay & "," & RepayDay & "," & CvvNo & "," & FormatDate.DateNum(EDate) & "," & CreditLimit & "," & TempLimit & "," & RepayAmount & ",'" & BankComList.Text.Replace("'", "''") & "'," & CMID & "," & Aid & ",@p0,@p1," & FormatDate.DateNum(Now) & ",'" & MarkBox.Text.Replace("'", "''") & "','" & Now & "')", Parm.CMCname, SalesName)
                 ' Keeps the 卡主列表 summary in step with the insert; deleting a card reverses both
                 ' figures.
-                [MyBase].UpdateSql("Update 卡主列表 set 卡数量=卡数量+1,卡片总额=卡片总额+" & CreditLimit & " where ID=" & CMID)
+                db.UpdateSql("Update 卡主列表 set 卡数量=卡数量+1,卡片总额=卡片总额+" & CreditLimit & " where ID=" & CMID)
 
                 '在卡片列表处添加新增的卡
                 LoadCardList()
@@ -228,8 +224,8 @@ Public Class CardManage
             ' Reached on both branches, so the card number is cleared even when the card already
             ' exists.
             DV.Dispose()
-            [MyBase].Close()
-            [MyBase].Dispose()
+            db.Close()
+            db.Dispose()
             '清空内容
             CardBox.Text = ""
             PwdBox.Text = "0"
@@ -251,14 +247,14 @@ Public Class CardManage
                 ' The count and total are lowered only when this cell is numeric, but the card is
                 ' deleted either way.
                 Dim CardLimit As Object = DataGridViewX1.SelectedRows(0).Cells(卡片额度.Index).Value
-                Dim [MyBase] As New SqlitDataBase
-                [MyBase].UpdateSql("Delete from 卡片列表 where CID=" & RowCid)
+                Dim db As New SqlitDataBase
+                db.UpdateSql("Delete from 卡片列表 where CID=" & RowCid)
                 '更新客户列表的汇总数据
                 If IsNumeric(CardLimit) Then
-                    [MyBase].UpdateSql("Update 卡主列表 set 卡数量=卡数量-1,卡片总额=卡片总额-" & CDbl(CardLimit).ToString(CultureInfo.InvariantCulture) & " where ID=" & CMID)
+                    db.UpdateSql("Update 卡主列表 set 卡数量=卡数量-1,卡片总额=卡片总额-" & CDbl(CardLimit).ToString(CultureInfo.InvariantCulture) & " where ID=" & CMID)
                 End If
-                [MyBase].Close()
-                [MyBase].Dispose()
+                db.Close()
+                db.Dispose()
                 ' The remaining rows keep their 序号 values until the next refresh.
                 DataGridViewX1.Rows.Remove(DataGridViewX1.SelectedRows(0))
             End If
