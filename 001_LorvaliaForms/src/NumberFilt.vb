@@ -9,21 +9,20 @@ Public Class NumberFilt
         Dim NumStr As String = ""
 
         If Num <> "" Then
-            Dim fh As String
+            Dim Sign As String
             If InStr(Num, "-") > 0 Then
-                fh = "-"
+                Sign = "-"
                 Num = Replace(Num, "-", "")
             Else
-                fh = ""
+                Sign = ""
             End If
             Dim numlen As Integer = Len(Num)
-            Dim NewNum(numlen) As String
-            Dim ix As Integer = 0
+            Dim Position As Integer = 0
             For i As Integer = numlen To 1 Step -1
-                ix = ix + 1
-                NumStr = IIf(ix = 5 Or ix = 9, Mid$(Num, i, 1) + ",", Mid$(Num, i, 1)) + NumStr
+                Position = Position + 1
+                NumStr = IIf(Position = 5 Or Position = 9, Mid$(Num, i, 1) + ",", Mid$(Num, i, 1)) + NumStr
             Next i
-            NumStr = fh + NumStr
+            NumStr = Sign + NumStr
         Else
             NumStr = "Err"
         End If

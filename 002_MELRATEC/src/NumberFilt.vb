@@ -4,17 +4,16 @@ Public Class NumberFilt
     ''' 对数字进行过滤
     ''' </summary>
     ''' <param name="Num">数字（可带小数点,可为负数）</param>
-    ''' <param name="spior">每四位之间的分隔符,当为空时不添加分隔符</param>
+    ''' <param name="Separator">每四位之间的分隔符,当为空时不添加分隔符</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Shared Function NumFilt(ByVal Num As String, Optional ByVal spior As String = " ")
+    Public Shared Function NumFilt(ByVal Num As String, Optional ByVal Separator As String = " ")
         ' Positions 5, 9 and 13 from the right take a separator, so only the first 16 integer
         ' digits are grouped.
         Dim 负数 As String
         Dim Result As String = ""
-        Dim x() As String
         Dim Part As String = ""
-        Dim OCoun As Integer
+        Dim Position As Integer
         If Num <> "" Then
             If InStr(Num, "-") > 0 Then 'InStr 返回 string2 在 string1 中的开始位置，未找到时返回0
                 负数 = "-"
@@ -30,12 +29,11 @@ Public Class NumberFilt
             End If
 
             Dim NumLen As Integer = Len(Num) '计算Num的字符串长度
-            ReDim x(NumLen)
-            OCoun = 0
+            Position = 0
             For j As Integer = NumLen To 1 Step -1 '应设定一个从最右到最左的步长
-                OCoun = OCoun + 1
+                Position = Position + 1
                 ' Example: "123456789" gives "1 2345 6789".
-                Result = IIf(OCoun = 5 Or OCoun = 9 Or OCoun = 13, Mid(Num, j, 1) & spior, Mid(Num, j, 1)) + Result '截取一个字长,依次从右到左将num中的每位截取、保存到result，每四位之间加分隔符
+                Result = IIf(Position = 5 Or Position = 9 Or Position = 13, Mid(Num, j, 1) & Separator, Mid(Num, j, 1)) + Result '截取一个字长,依次从右到左将num中的每位截取、保存到result，每四位之间加分隔符
             Next
 
             ' A fraction worth zero is dropped, so "12.00" gives "12".
