@@ -18,12 +18,12 @@ Public Class ChineseNum
         Dim p As Integer
         Dim sLen As Integer
         Dim NumString, NumChar, NumUnit As String
-        Dim ZeronString As String = String.Empty
-        Dim IsNegative As String = String.Empty
+        Dim Result As String = String.Empty
+        Dim NegativePrefix As String = String.Empty
         ' The sign is removed from the number and returned as a "(负)" prefix, so -5 gives
         ' "(负)五元整".
         If Left(Num, 1) = "-" Then
-            IsNegative = "(负)"
+            NegativePrefix = "(负)"
             Num = Replace(Num, "-", "")
         End If
         Try
@@ -45,48 +45,48 @@ Public Class ChineseNum
             '取得该位的单位
             NumUnit = strUnits.Substring(sLen - p - 1, 1)
             If NumChar <> "零" Then
-                ZeronString = ZeronString & NumChar & NumUnit
+                Result = Result & NumChar & NumUnit
             Else
                 If NumUnit = "亿" OrElse NumUnit = "万" OrElse NumUnit = "元" OrElse NumUnit = "零" Then
                     '亿、万、元前面的零抹掉
-                    While ZeronString.EndsWith("零")
-                        ZeronString = ZeronString.Substring(0, ZeronString.Length - 1)
+                    While Result.EndsWith("零")
+                        Result = Result.Substring(0, Result.Length - 1)
                     End While
                 End If
                 If NumUnit = "亿" Then
-                    ZeronString += NumUnit '亿无论如何都加入
-                ElseIf NumUnit = "万" AndAlso Not ZeronString.EndsWith("亿") Then
-                    ZeronString += NumUnit '万如果不是在亿后面就加入，即抹掉万
+                    Result += NumUnit '亿无论如何都加入
+                ElseIf NumUnit = "万" AndAlso Not Result.EndsWith("亿") Then
+                    Result += NumUnit '万如果不是在亿后面就加入，即抹掉万
                 ElseIf NumUnit = "元" Then
-                    ZeronString += NumUnit '元无论如何都加入
+                    Result += NumUnit '元无论如何都加入
                 Else
-                    Dim endwith_ As Boolean = ZeronString.EndsWith("亿")
-                    Dim endwith0 As Boolean = ZeronString.EndsWith("零")
+                    Dim endsWithYi As Boolean = Result.EndsWith("亿")
+                    Dim endsWithZero As Boolean = Result.EndsWith("零")
 
-                    If ZeronString.Length > 1 Then
-                        Dim startwith0 As Boolean = ZeronString.Substring(ZeronString.Length - 2, 2).StartsWith("零")
-                        If Not endwith0 AndAlso (startwith0 OrElse Not endwith_) Then
-                            ZeronString += NumChar
+                    If Result.Length > 1 Then
+                        Dim lastTwoStartWithZero As Boolean = Result.Substring(Result.Length - 2, 2).StartsWith("零")
+                        If Not endsWithZero AndAlso (lastTwoStartWithZero OrElse Not endsWithYi) Then
+                            Result += NumChar
                         End If
                     Else
-                        If Not endwith0 AndAlso Not endwith_ Then
-                            ZeronString += NumChar
+                        If Not endsWithZero AndAlso Not endsWithYi Then
+                            Result += NumChar
                         End If
                     End If
                 End If
             End If
         Next
         '最后一个字符如果为零则去掉
-        While ZeronString.EndsWith("零")
-            ZeronString = ZeronString.Substring(0, ZeronString.Length - 1)
+        While Result.EndsWith("零")
+            Result = Result.Substring(0, Result.Length - 1)
         End While
-        If ZeronString = "" Then ZeronString = "零元" '金额为零
+        If Result = "" Then Result = "零元" '金额为零
 
         '最后一个字符如果为元则加个整字，反之什么都不加
-        While ZeronString.EndsWith("元")
-            ZeronString += "整"
+        While Result.EndsWith("元")
+            Result += "整"
         End While
-        Return IsNegative & ZeronString
+        Return NegativePrefix & Result
     End Function
 
 End Class

@@ -41,8 +41,8 @@ Public Class CutPictures
             ' Num is 1-based. With columns 75 px wide, Num 1 copies from x 0 and Num 2 copies from
             ' x 75.
             Dim srcRect As Rectangle = New Rectangle((Num * PhotoWidth) - PhotoWidth, 0, PhotoWidth, PhotoBitHeight)
-            Dim descRect As Rectangle = New Rectangle(0, 0, PhotoWidth, PhotoBitHeight)
-            g.DrawImage(PhotoBig, descRect, srcRect, GraphicsUnit.Pixel)
+            Dim destRect As Rectangle = New Rectangle(0, 0, PhotoWidth, PhotoBitHeight)
+            g.DrawImage(PhotoBig, destRect, srcRect, GraphicsUnit.Pixel)
             g.Dispose()
             If Tbg = 0 Then
                 Return bm
@@ -81,8 +81,8 @@ Public Class CutPictures
             Dim bm As Bitmap = New Bitmap(PhotoWidth, PhotoBitHeight, PixelFormat.Format32bppRgb)
             Dim g As Graphics = Graphics.FromImage(bm)
             Dim srcRect As Rectangle = New Rectangle(BeginWidth, 0, PhotoWidth, PhotoBitHeight)
-            Dim descRect As Rectangle = New Rectangle(0, 0, PhotoWidth, PhotoBitHeight)
-            g.DrawImage(PhotoBig, descRect, srcRect, GraphicsUnit.Pixel)
+            Dim destRect As Rectangle = New Rectangle(0, 0, PhotoWidth, PhotoBitHeight)
+            g.DrawImage(PhotoBig, destRect, srcRect, GraphicsUnit.Pixel)
             g.Dispose()
             PhotoBig.Dispose()
             Return bm

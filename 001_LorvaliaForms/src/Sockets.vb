@@ -61,7 +61,7 @@ Public Class Sockets
         While True
             If Tsocket.GetStream.DataAvailable Then
                 Try
-                    Dim btLen As Integer = Tsocket.Available.ToString
+                    Dim btLen As Integer = Tsocket.Available
 
                     Dim reads(btLen - 1) As Byte
                     Tsocket.GetStream.Read(reads, 0, reads.Length)

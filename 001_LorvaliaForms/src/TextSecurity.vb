@@ -12,7 +12,7 @@ Public Class TextSecurity
         Dim desKey() As Byte = System.Text.Encoding.Unicode.GetBytes(key)
 
         ' Use the hash value to generate the key.
-        Dim Hash() As Byte = (CreateHash.ComputeHash(desKey))
+        Dim Hash() As Byte = CreateHash.ComputeHash(desKey)
 
         ReDim Preserve Hash(length - 1)
         Return Hash
