@@ -16,7 +16,7 @@ Public Module MySharedFunctions
         MonthCombox.DisplayMember = "Text"
         MonthCombox.ValueMember = "Key"
         If MonthCombox.Items.Count > 0 Then MonthCombox.SelectedIndex = MonthCombox.Items.Count - 1
-        SalesBox.DataSource = New ShowSalse().List1
+        SalesBox.DataSource = New ShowSalse().ListWithFee
         SalesBox.DisplayMember = "Text"
         SalesBox.ValueMember = "strkey"
         If SalesBox.Items.Count > 0 Then SalesBox.SelectedIndex = 0

@@ -26,7 +26,7 @@ Public Class ShowSalse
     End Function
 
 
-    Public Function List1() As ArrayList
+    Public Function ListWithFee() As ArrayList
         Dim Records As New ArrayList
         Dim SqliteDB As New SqlitDataBase
         Dim dataview As DataView

@@ -128,7 +128,7 @@ Partial Public Class TradingAP
     ''' <remarks></remarks>
     Private Sub LoadSalesList()
         ShowSalse = New ShowSalse
-        SalesBox.DataSource = ShowSalse.List1
+        SalesBox.DataSource = ShowSalse.ListWithFee
         SalesBox.DisplayMember = "Text"
         ' The value is a text key that ButtonX1 later splits on "|".
         SalesBox.ValueMember = "strkey"

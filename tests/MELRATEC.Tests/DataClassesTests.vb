@@ -122,9 +122,9 @@ Public Class DataClassesTests
         Assert.Equal(2, List.Count)
         Assert.Equal(1, CType(List(0), ComboxData).Key)
         Assert.Equal("张三", CType(List(0), ComboxData).Text)
-        Assert.Equal("2|300", CType(New ShowSalse().List1()(1), ComboxData).strkey)
+        Assert.Equal("2|300", CType(New ShowSalse().ListWithFee()(1), ComboxData).strkey)
         TestData.Scalar("DELETE FROM 销售列表")
-        Dim Empty As ComboxData = New ShowSalse().List1()(0)
+        Dim Empty As ComboxData = New ShowSalse().ListWithFee()(0)
         Assert.Equal("无销售", Empty.Text)
         Assert.Equal("0", Split(Empty.strkey, "|")(0))
     End Sub
