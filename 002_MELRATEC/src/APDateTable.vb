@@ -42,7 +42,7 @@ Public Class APDateTable
         End If
         tb.Rows.Add(r)
     End Sub
-    Public Function DateSet() As DataSet
+    Public Function DataSet() As DataSet
         ' A DataTable can belong to only one DataSet, so calling this twice raises an error.
         ds = New DataSet
         ds.Tables.Add(tb)

@@ -28,14 +28,14 @@ Partial Public Class CardMaster
             Dim oledbstr As String
             oledbstr = "select * from [Sheet1$]"
             Imp_xls.Open()
-            Dim OleDB_Da_str As New OleDb.OleDbDataAdapter(oledbstr, Imp_xls)
+            Dim OleDB_Da As New OleDb.OleDbDataAdapter(oledbstr, Imp_xls)
             ' The builder derives INSERT commands from the select, and the brackets quote the
             ' template's header names.
-            Dim OleDB_Da_Insert As New OleDb.OleDbCommandBuilder(OleDB_Da_str)
+            Dim OleDB_Da_Insert As New OleDb.OleDbCommandBuilder(OleDB_Da)
             OleDB_Da_Insert.QuotePrefix = "["  '插入语句中列标题前缀
             OleDB_Da_Insert.QuoteSuffix = "]"   '插入语句中列标题后缀
             Dim ds As New DataSet
-            OleDB_Da_str.Fill(ds, "Table1")
+            OleDB_Da.Fill(ds, "Table1")
 
             Dim sqlite As New SqlitDataBase
             Dim dv1 As DataView = sqlite.SelectSql("select *  from 卡片列表 order by 客户ID asc,代理ID asc")
@@ -59,7 +59,7 @@ Partial Public Class CardMaster
             sqlite.Close()
             sqlite.Dispose()
             ' Only rows added above are written, appended below the template's existing rows.
-            OleDB_Da_str.Update(ds, "Table1") '更新DATASET数据集的中的数据
+            OleDB_Da.Update(ds, "Table1") '更新DATASET数据集的中的数据
             Imp_xls.Close()
             Imp_xls = Nothing
 

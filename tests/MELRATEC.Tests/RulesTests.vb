@@ -29,8 +29,8 @@ Public Class RulesTests
         Assert.Equal(100.5D, Table.DataTable.Rows(0)("APMoney"))
         Assert.Equal(1S, Table.DataTable.Rows(0)("isAP"))
         Assert.True(IsDBNull(Table.DataTable.Rows(1)("APMoney")))
-        Assert.Same(Table.DataTable, Table.DateSet().Tables(0))
-        Assert.ThrowsAny(Of ArgumentException)(Sub() Table.DateSet())
+        Assert.Same(Table.DataTable, Table.DataSet().Tables(0))
+        Assert.ThrowsAny(Of ArgumentException)(Sub() Table.DataSet())
     End Sub
 
     <Fact>
