@@ -40,7 +40,7 @@ Public Class Sockets
         Dim Pos As Integer
         Dim timeNow As DateTime
 
-        Dim sendMsgValue() As Byte = New Byte(199) {}
+        Dim HeadBytes() As Byte = New Byte(199) {}
 
         '初始化连接
         Try
@@ -70,9 +70,9 @@ Public Class Sockets
                         headStream.Write(reads, 0, btLen) '头部未收全，先存起来
                     ElseIf Tcount = -1 Then
                         headStream.Write(reads, 0, btLen) : reads = headStream.ToArray() : btLen = reads.Length
-                        Array.Copy(reads, sendMsgValue, 200)
-                        Tcount = Request.Key(System.Text.Encoding.Default.GetString(sendMsgValue), "Len")
-                        Result = Request.Key(System.Text.Encoding.Default.GetString(sendMsgValue), "ResultValue")
+                        Array.Copy(reads, HeadBytes, 200)
+                        Tcount = Request.Key(System.Text.Encoding.Default.GetString(HeadBytes), "Len")
+                        Result = Request.Key(System.Text.Encoding.Default.GetString(HeadBytes), "ResultValue")
 
                         If Tcount < 0 OrElse btLen - 200 > Tcount Then
                             Throw New System.IO.InvalidDataException()
